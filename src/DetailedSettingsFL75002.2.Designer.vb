@@ -1,0 +1,72 @@
+Partial Class DetailedSettingsFL75002
+    Inherits System.Windows.Forms.Form
+#Region " Windows Form Designer generated code "
+
+    Friend WithEvents group_reg01 As System.Windows.Forms.GroupBox
+    Friend WithEvents cmd_reg_01_write As System.Windows.Forms.Button
+    Friend WithEvents cmd_reg_01_read As System.Windows.Forms.Button
+    Friend WithEvents reg01_23 As System.Windows.Forms.CheckBox
+    Friend WithEvents reg01_22 As System.Windows.Forms.CheckBox
+    Friend WithEvents reg01_21 As System.Windows.Forms.CheckBox
+    Friend WithEvents reg01_20 As System.Windows.Forms.CheckBox
+    Friend WithEvents reg01_19 As System.Windows.Forms.CheckBox
+    Friend WithEvents reg01_18 As System.Windows.Forms.CheckBox
+    Friend WithEvents reg01_17 As System.Windows.Forms.CheckBox
+    Friend WithEvents reg01_16 As System.Windows.Forms.CheckBox
+    Friend WithEvents reg01_15 As System.Windows.Forms.CheckBox
+    Friend WithEvents reg01_14 As System.Windows.Forms.CheckBox
+    Friend WithEvents reg01_13 As System.Windows.Forms.CheckBox
+    Friend WithEvents reg01_12 As System.Windows.Forms.CheckBox
+    Friend WithEvents reg01_11 As System.Windows.Forms.CheckBox
+    Friend WithEvents reg01_10 As System.Windows.Forms.CheckBox
+    Friend WithEvents reg01_9 As System.Windows.Forms.CheckBox
+    Friend WithEvents reg01_8 As System.Windows.Forms.CheckBox
+    Friend WithEvents reg01_0 As System.Windows.Forms.CheckBox
+    Friend WithEvents reg01_1 As System.Windows.Forms.CheckBox
+    Friend WithEvents reg01_7 As System.Windows.Forms.CheckBox
+    Friend WithEvents reg01_6 As System.Windows.Forms.CheckBox
+    Friend WithEvents reg01_5 As System.Windows.Forms.CheckBox
+    Friend WithEvents reg01_4 As System.Windows.Forms.CheckBox
+    Friend WithEvents reg01_3 As System.Windows.Forms.CheckBox
+    Friend WithEvents reg01_2 As System.Windows.Forms.CheckBox
+    Friend WithEvents group_reg09 As System.Windows.Forms.GroupBox
+    Friend WithEvents reg0Bx_4_to_2 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents reg0Bx_9_to_7 As System.Windows.Forms.ComboBox
+    Friend WithEvents reg0Bx_17_to_14 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents reg0Bx_23_to_21 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents reg0Bx_13_to_10 As System.Windows.Forms.ComboBox
+    Friend WithEvents reg0Bx_20_to_18 As System.Windows.Forms.ComboBox
+    Friend WithEvents cmd_reg_0Bx_write As System.Windows.Forms.Button
+    Friend WithEvents cmd_reg_0Bx_read As System.Windows.Forms.Button
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents reg0Dx_4 As System.Windows.Forms.CheckBox
+    Friend WithEvents reg0Dx_3 As System.Windows.Forms.CheckBox
+    Friend WithEvents cmd_reg_0Dx_write As System.Windows.Forms.Button
+    Friend WithEvents cmd_reg_0Dx_read As System.Windows.Forms.Button
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents reg0Dx_2_to_0 As System.Windows.Forms.ComboBox
+    Friend WithEvents reg0Dx_6 As System.Windows.Forms.CheckBox
+    Friend WithEvents reg0Dx_5 As System.Windows.Forms.CheckBox
+    Friend WithEvents reg0Dx_7 As System.Windows.Forms.CheckBox
+    Friend WithEvents GroupBox5 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents reg08x_9_to_8 As System.Windows.Forms.ComboBox
+    Friend WithEvents reg08x_11 As System.Windows.Forms.CheckBox
+    Friend WithEvents reg08x_10 As System.Windows.Forms.CheckBox
+    Friend WithEvents cmd_reg_08x_write As System.Windows.Forms.Button
+    Friend WithEvents cmd_reg_08x_read As System.Windows.Forms.Button
+    Friend WithEvents reg08x_7_to_4 As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents Label23 As System.Windows.Forms.Label
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents reg08x_3_to_0 As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents GroupBox6 As System.Windows.Forms.GroupBox
+    Friend WithEvents cmd_reg_06x_write As System.Windows.Forms.Button
+    Friend WithEvents cmd_reg_06x_read As System.Windows.Forms.Button
+#End Region
+End Class

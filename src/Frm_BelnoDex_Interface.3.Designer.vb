@@ -1,0 +1,60 @@
+Partial Class Frm_BelnoDex_Interface
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents Label23 As System.Windows.Forms.Label
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents Panel6 As System.Windows.Forms.Panel
+    Friend WithEvents Panel5 As System.Windows.Forms.Panel
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox_Ext_Pre_Scaler As System.Windows.Forms.GroupBox
+    Friend WithEvents Button_TALDAVEX70x_Synth_Diagram As System.Windows.Forms.Button
+    Friend WithEvents Button_Frequency_Hop As System.Windows.Forms.Button
+    Friend WithEvents Button_Ramp_GUI As System.Windows.Forms.Button
+    Friend WithEvents GroupBox_Main As System.Windows.Forms.GroupBox
+    Friend WithEvents Button_LoadRegFile As System.Windows.Forms.Button
+    Friend WithEvents Button_SaveRegFile As System.Windows.Forms.Button
+    Friend WithEvents Timer_BLink_LoadRegFile As System.Windows.Forms.Timer
+    Friend WithEvents DeveloperModeRequiresPasswordToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HelpToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AboutBelnoDexesizerInterfaceToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DeveloperModeRequiresPasswordToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CheckBox_DisableHistWhenSwitchWindow As System.Windows.Forms.CheckBox
+    Friend WithEvents radio_divmode_override As System.Windows.Forms.RadioButton
+    Friend WithEvents radio_divmode_auto As System.Windows.Forms.RadioButton
+    Friend WithEvents TextBox_VCO_Mode As System.Windows.Forms.TextBox
+    Friend WithEvents Label_main_version As System.Windows.Forms.Label
+    Friend WithEvents Panel3 As System.Windows.Forms.Panel
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents CheckBox_main_exact_freq As System.Windows.Forms.CheckBox
+    Friend WithEvents GroupBox_exact_freq As System.Windows.Forms.GroupBox
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents TextBox_reg_12 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_f_gcd As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_f_pd As System.Windows.Forms.TextBox
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents CheckBox_auto_BW As System.Windows.Forms.CheckBox
+    Friend WithEvents Label_rf_pow_boosr As System.Windows.Forms.Label
+    Friend WithEvents ComboBox_rf_pow_boos As System.Windows.Forms.ComboBox
+    Friend WithEvents GroupBox_Ext_Enable_Pins As System.Windows.Forms.GroupBox
+    Friend WithEvents CheckBox_LO_SEL As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox_LO_2_EN As System.Windows.Forms.CheckBox
+    Friend WithEvents Label_Mixer_Power As System.Windows.Forms.Label
+    Friend WithEvents ComboBox_Mixer_Power As System.Windows.Forms.ComboBox
+    Friend WithEvents Main_ChipInfo_TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Select_PROD_ID_Button As System.Windows.Forms.Button
+    Friend WithEvents Button_vco_gui As System.Windows.Forms.Button
+    Friend WithEvents GroupBox_LPF_LUT As System.Windows.Forms.GroupBox
+    Friend WithEvents CheckBox_Auto As System.Windows.Forms.CheckBox
+    Friend WithEvents Button_write_LPF_Auto_Freq As System.Windows.Forms.Button
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents ComboBox_LPF_Freq_Auto As System.Windows.Forms.ComboBox
+    Friend WithEvents ToolTip_rf_power_register As System.Windows.Forms.ToolTip
+    Friend WithEvents Label_rf_output_divider As System.Windows.Forms.Label
+    Friend WithEvents TextBox_rf_output_divider As System.Windows.Forms.TextBox
+
+End Class
