@@ -192,13 +192,13 @@ ExitWithErr:
         End If
 
         If chkAutoLeakAdj.Checked = True Then
-            set_leak_auto(True, txtVCOcycles.Text)
-            set_leak(0)
+            Mod_REGSET_BELNODEX.set_leak_auto(True, txtVCOcycles.Text)
+            Mod_REGSET_BELNODEX.set_leak(0)
             ' Reread register 9 after the leak calls so the form shows what the device holds now,
             ' not what was just written.
             reg_09_read_and_update_form()
         Else
-            set_leak_auto(False, txtVCOcycles.Text)
+            Mod_REGSET_BELNODEX.set_leak_auto(False, txtVCOcycles.Text)
         End If
     End Sub
 

@@ -254,13 +254,13 @@ check_for_errors:
         End If
 
         If (chkAutoLeakAdj.Checked = True) Then
-            set_leak_auto(True, txtVCOcycles.Text)
-            set_leak(0)
+            Mod_REGSET_BELNODEX.set_leak_auto(True, txtVCOcycles.Text)
+            Mod_REGSET_BELNODEX.set_leak(0)
             ' Reads register 9 back after set_leak so the form shows the register as it is after
             ' the automatic leak setting.
             reg_09_read_and_update_form()
         Else
-            set_leak_auto(False, txtVCOcycles.Text)
+            Mod_REGSET_BELNODEX.set_leak_auto(False, txtVCOcycles.Text)
         End If
 
     End Sub

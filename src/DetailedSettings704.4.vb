@@ -298,12 +298,12 @@ ErrorHandler:
         ' the box keeps showing that replacement.
         If Not (IsNumeric(txtVCOcycles.Text)) Or txtVCOcycles.Text = "" Then txtVCOcycles.Text = "0.0"
         If chkAutoLeakAdj.Checked = True Then
-            set_leak_auto(True, txtVCOcycles.Text)
+            Mod_REGSET_BELNODEX.set_leak_auto(True, txtVCOcycles.Text)
             ' Register 9 is read back after each change so the form shows its state after
             ' set_leak_auto.
             reg_09_read_and_update_form()
         Else
-            set_leak_auto(False, txtVCOcycles.Text)
+            Mod_REGSET_BELNODEX.set_leak_auto(False, txtVCOcycles.Text)
             reg_09_read_and_update_form()
         End If
     End Sub

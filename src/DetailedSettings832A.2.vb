@@ -277,12 +277,12 @@ errhandler:
         ' afterwards, so the controls show the register as it stands after set_leak_auto and
         ' set_leak(0).
         If chkAutoLeakAdj.Checked Then
-            set_leak_auto(True, CDbl(txtVCOcycles.Text))
-            set_leak(0)
+            Mod_REGSET_BELNODEX.set_leak_auto(True, CDbl(txtVCOcycles.Text))
+            Mod_REGSET_BELNODEX.set_leak(0)
             reg_09_read_and_update_form()
         Else
 
-            set_leak_auto(False, CDbl(txtVCOcycles.Text))
+            Mod_REGSET_BELNODEX.set_leak_auto(False, CDbl(txtVCOcycles.Text))
 
 
         End If

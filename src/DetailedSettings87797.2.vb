@@ -5,7 +5,6 @@ Imports BelnoDex.Module_Input_from_TextBox
 Imports System.Drawing.Drawing2D
 Imports BelnoDex.Mod_REGSET_BELNODEX
 Imports BelnoDex.Generic_RW_Regs
-Imports BelnoDex.Complex_Functions
 
 Partial Public Class DetailedSettings87797
     Inherits System.Windows.Forms.Form

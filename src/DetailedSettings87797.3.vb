@@ -320,12 +320,12 @@ Err_Renamed: OnErrorEvent()
 		If Not (IsNumeric(txtVCOcycles.Text)) Or txtVCOcycles.Text = "" Then txtVCOcycles.Text = "0.0"
 
 		If chkAutoLeakAdj.Checked = True Then
-			set_leak_auto(True, CDbl(txtVCOcycles.Text))
+			Mod_REGSET_BELNODEX.set_leak_auto(True, CDbl(txtVCOcycles.Text))
 			' Register 9 is re-read after the mode change so the form reflects the chip rather
 			' than the last values typed.
 			reg_09_read_and_update_form()
 		Else
-			set_leak_auto(False, CDbl(txtVCOcycles.Text))
+			Mod_REGSET_BELNODEX.set_leak_auto(False, CDbl(txtVCOcycles.Text))
 			reg_09_read_and_update_form()
 		End If
 

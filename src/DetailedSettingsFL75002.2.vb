@@ -1,10 +1,7 @@
 Imports BelnoDex.Module_Bit_Utils 'for get_bitslice class
-Imports BelnoDex.Delay_and_Timeout_Utilities
 Imports BelnoDex.Generic_RW_Regs
 Imports System.Math
 Imports System.Drawing.Color
-Imports BelnoDex.Reg_and_Text_Utilities
-Imports BelnoDex.Frac_Mode_Utilities
 
 Partial Public Class DetailedSettingsFL75002
     Inherits System.Windows.Forms.Form

@@ -144,7 +144,7 @@ Module FTDI_Module_Layer0_V1p2
     (ByVal lngHandle As Integer, _
     ByVal Latency As Byte) As Integer
 
-    Private Declare Sub Sleep Lib "kernel32" (ByVal dwMilliseconds As Long)
+    Public Declare Sub Sleep Lib "kernel32" (ByVal dwMilliseconds As Long)
 
     ''------------------------------------------------------------------------------------------------------------------------
     ''basic MPSSE COMMANDS

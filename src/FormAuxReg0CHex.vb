@@ -8,7 +8,7 @@ Public Class FormAuxReg0CHex
     Private Sub cmd_reg_12_write_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd_reg_12_write.Click
         Dim Value As Long = 0
 
-        If (CURRENT_CHIP_INFO.REGSET = TALDAVEX_Device_settings.TALDAVEX6855_SET) Then
+        If (CURRENT_CHIP_INFO.REGSET = REGSET_E9301) Then
 
             ' &HFFFFFF = 16777215, the largest 24-bit value.
             GetLong_from_TxtBox(Value, False, TextBox_reg12, 0, &HFFFFFF, False)
@@ -39,7 +39,7 @@ Public Class FormAuxReg0CHex
 
         ' The slice widths match the write limits: bits 23..0 on the 6855 set, bits 13..0
         ' otherwise.
-        If (CURRENT_CHIP_INFO.REGSET = TALDAVEX_Device_settings.TALDAVEX6855_SET) Then
+        If (CURRENT_CHIP_INFO.REGSET = REGSET_E9301) Then
             TextBox_reg12.Text = Str(Get_Bit_Slice(BFValue_12, 23, 0))
         Else
             TextBox_reg12.Text = Str(Get_Bit_Slice(BFValue_12, 13, 0))

@@ -65,8 +65,8 @@ ErrorControl:
 
         ' Calculate the new value of the registers
         Calculate_fdiv_idiv(Freq_1, True, vco_div, ref_div, fvco, 0, 0, 0)
-        set_intg_register(ref_div)
-        set_frac_register(vco_div)
+        Mod_REGSET_BELNODEX.set_intg_register(ref_div)
+        Mod_REGSET_BELNODEX.set_frac_register(vco_div)
 
         ' Sleep blocks the UI thread, so the form freezes for both dwell periods. The timer cannot
         ' raise another Tick until this handler returns. The dwell text is converted implicitly to
@@ -74,8 +74,8 @@ ErrorControl:
         System.Threading.Thread.Sleep(Dwell.Text)
 
         Calculate_fdiv_idiv(Freq_2, True, vco_div, ref_div, fvco, 0, 0, 0)
-        set_intg_register(ref_div)
-        set_frac_register(vco_div)
+        Mod_REGSET_BELNODEX.set_intg_register(ref_div)
+        Mod_REGSET_BELNODEX.set_frac_register(vco_div)
 
         System.Threading.Thread.Sleep(Dwell.Text)
 

@@ -16,7 +16,7 @@ Public Class Form_HMCxxx_RF_Block_Diagram
 
         Me.txt_diagram_Xtal_Freq.Text = My.Forms.Frm_BelnoDex_Interface.txt_Xtal_Freq.Text
 
-        Call get_Rint(Rint)
+        Call Mod_REGSET_BELNODEX.get_Rint(Rint)
         Me.txt_diagram_R_Divider.Text = "/" & Rint
 
         Call Get_Double_From_String(My.Forms.Frm_BelnoDex_Interface.TextBox_VCO_freq_from_REG.Text, Freq_from_REG, 0, 0)
@@ -29,10 +29,10 @@ Public Class Form_HMCxxx_RF_Block_Diagram
         Call Get_Double_From_String(My.Forms.Frm_BelnoDex_Interface.TextBox_OUT_freq_from_REG.Text, Freq_from_REG, 0, 0)
         Me.TextBox_diagram_OUT_freq_from_REG.Text = Format(Freq_from_REG, "#######.########")
 
-        Call get_intg_register(intg_register)
+        Call Mod_REGSET_BELNODEX.get_intg_register(intg_register)
         Me.TextBox_N_Int.Text = intg_register
 
-        Call get_frac_register(frac_register)
+        Call Mod_REGSET_BELNODEX.get_frac_register(frac_register)
         ' The fractional register counts in units of 2^24, so this shows the fraction as a
         ' decimal, e.g. 8388608 / 16777216 = 0.5.
         Me.TextBox_N_Frac.Text = frac_register / (2 ^ 24)

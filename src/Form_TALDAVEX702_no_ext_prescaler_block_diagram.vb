@@ -17,7 +17,7 @@ Public Class Form_TALDAVEX702_no_ext_prescaler_block_diagram
         Dim intg As Long
         Dim frac As Long
 
-        get_Rint(Rint)
+        Mod_REGSET_BELNODEX.get_Rint(Rint)
         txt_diagram_R_Divider.Text = "/" & Rint
 
         String_Utils.Get_Double_From_String(Frm_BelnoDex_Interface.TextBox_OUT_freq_from_REG.Text, div, 0, 0)
@@ -25,9 +25,9 @@ Public Class Form_TALDAVEX702_no_ext_prescaler_block_diagram
         String_Utils.Get_Double_From_String(Frm_BelnoDex_Interface.txt_Comparison_Freq.Text, div, 0, 0)
         TextBox_Diagram_Comparison_Freq.Text = Format(div, "#######.########")
 
-        get_intg_register(intg)
+        Mod_REGSET_BELNODEX.get_intg_register(intg)
         TextBox_N_Int.Text = intg
-        get_frac_register(frac)
+        Mod_REGSET_BELNODEX.get_frac_register(frac)
         ' Shows the fractional register as a fraction of 2^24; a register value of 8388608
         ' displays 0.5.
         TextBox_N_Frac.Text = frac / (2 ^ 24)

@@ -12,7 +12,7 @@ Public Class Form_TALDAVEX7xx_Module_Block_Diagram
 
         txt_diagram_Xtal_Freq.Text = Frm_BelnoDex_Interface.txt_Xtal_Freq.Text
 
-        Get_Rint(R_DIVIDER)
+        Mod_REGSET_BELNODEX.Get_Rint(R_DIVIDER)
 
         txt_diagram_R_Divider.Text = "/" & R_DIVIDER
 
@@ -36,11 +36,11 @@ Public Class Form_TALDAVEX7xx_Module_Block_Diagram
         TextBox_Diagram_Comparison_Freq.Text = Format(DVAL, "#######.########")
 
 
-        Get_intg_register(N_INT)
+        Mod_REGSET_BELNODEX.Get_intg_register(N_INT)
 
         TextBox_N_Int.Text = N_INT
 
-        Get_frac_register(N_FRAC)
+        Mod_REGSET_BELNODEX.Get_frac_register(N_FRAC)
 
         ' The fractional register counts in steps of 2^24, so 8388608 shows as 0.5. "/" always
         ' gives a Double here, so no integer truncation.

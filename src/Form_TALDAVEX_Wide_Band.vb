@@ -15,7 +15,7 @@ Public Class Form_TALDAVEX_Wide_Band
 
 
 
-        Call get_Rint(dummy_64)
+        Call Mod_REGSET_BELNODEX.get_Rint(dummy_64)
         txt_diagram_R_Divider.Text = "/" & dummy_64
         'frame intr frequencies
 
@@ -39,9 +39,9 @@ Public Class Form_TALDAVEX_Wide_Band
         Frm_BelnoDex_Interface.TextBox_OUT_freq_from_REG.Text = (dummy_string1)
         dummy_string1 = Format(dummy_double, "#######.########")
         TextBox_diagram_OUT_freq_from_REG.Text = dummy_string1
-        Call get_intg_register(intg_value)
+        Call Mod_REGSET_BELNODEX.get_intg_register(intg_value)
         TextBox_N_Int.Text = intg_value
-        Call get_frac_register(frac_value)
+        Call Mod_REGSET_BELNODEX.get_frac_register(frac_value)
         ' The fractional register counts in units of 1/2^24, so 8388608 shows as 0.5.
         TextBox_N_Frac.Text = frac_value / (2 ^ 24)
         TextBox_Mode.Text = "/ " + Frm_BelnoDex_Interface.txt_vco_to_out_divider.Text

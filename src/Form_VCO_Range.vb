@@ -57,8 +57,8 @@ Public Class Form_VCO_Range
             div_err = -1
         End If
 
-        set_intg_register(intg_value)
-        set_frac_register(frac_value)
+        Mod_REGSET_BELNODEX.set_intg_register(intg_value)
+        Mod_REGSET_BELNODEX.set_frac_register(frac_value)
         TextBox_crt_freq.Text = Format(crt_freq, "#0.##")
 
         ' The scan runs on the UI thread. This pump is where the new frequency repaints and a Stop
@@ -66,7 +66,7 @@ Public Class Form_VCO_Range
         ' and reading lock status.
         Application.DoEvents()
         Sleep(25)
-        get_lockstatus(locked)
+        Mod_REGSET_BELNODEX.get_lockstatus(locked)
 
     End Sub
 

@@ -47,15 +47,15 @@ Public Class Form_VCO_Range_WideBand
       div_err = -1
     End If
 
-    Call set_intg_register(fnum)
-    Call set_frac_register(fint)
+    Call Mod_REGSET_BELNODEX.set_intg_register(fnum)
+    Call Mod_REGSET_BELNODEX.set_frac_register(fint)
 
     TextBox_crt_freq.Text = Format(crt_freq, "#0.##")
     Application.DoEvents()
 
     Sleep(25)
 
-    Call get_lockstatus(locked)
+    Call Mod_REGSET_BELNODEX.get_lockstatus(locked)
 
   End Sub
 
@@ -388,19 +388,19 @@ Public Class Form_VCO_Range_WideBand
     Else
       Call Frm_BelnoDex_Interface.Set_Intg_Mode()
     End If
-    Call get_Rint(Rtmp)
-    Call set_RdivAndUseOrNot(Rtmp)
+    Call Mod_REGSET_BELNODEX.get_Rint(Rtmp)
+    Call Mod_REGSET_BELNODEX.set_RdivAndUseOrNot(Rtmp)
     Calculate_fdiv_idiv(crt_freq, USE_FRAC_MODE, fint, fnum, freq_act, 0, 0, 0)
     ' Integer mode writes a zero fraction before the integer part; fractional mode writes the
     ' integer part first.
     If USE_FRAC_MODE = True Then
-      Call set_intg_register(fnum) 'Write integer part
-      Call set_frac_register(fint)  'Write fraction part
+      Call Mod_REGSET_BELNODEX.set_intg_register(fnum) 'Write integer part
+      Call Mod_REGSET_BELNODEX.set_frac_register(fint)  'Write fraction part
     Else
-      Call set_frac_register(0)  'Write fraction part
-      Call set_intg_register(fnum) 'Write integer part
+      Call Mod_REGSET_BELNODEX.set_frac_register(0)  'Write fraction part
+      Call Mod_REGSET_BELNODEX.set_intg_register(fnum) 'Write integer part
     End If
-    Call get_lockstatus(locked)  'Prepare or circuit for LD reading
+    Call Mod_REGSET_BELNODEX.get_lockstatus(locked)  'Prepare or circuit for LD reading
     freq_textbox.Text = Format(crt_freq, "#0.##")
     freq_textbox.Refresh()
     Application.DoEvents()

@@ -22,8 +22,8 @@ Partial Public Class Frm_BelnoDex_Interface
 		Dim ref_freq As Double
 		'get integer , frac and rint value
 		Get_Rint_from_Reg_and_Update_Form(RINT)
-		get_frac_register(FRAC)
-		get_intg_register(INTG)
+		Mod_REGSET_BELNODEX.get_frac_register(FRAC)
+		Mod_REGSET_BELNODEX.get_intg_register(INTG)
 
 		' A RINT of zero or less would make the reference division meaningless, so all three
 		' frequency boxes show 0 instead.
@@ -34,7 +34,7 @@ Partial Public Class Frm_BelnoDex_Interface
 			Select Case CURRENT_CHIP_INFO.PROD_ID
 
 				Case "TALDAVEX6856LP4LE"
-					get_Ref_Prescaler(REF_PRESCALER)
+					Mod_REGSET_BELNODEX.get_Ref_Prescaler(REF_PRESCALER)
 					ref_freq = XTAL_freq / RINT / REF_PRESCALER
 
 				Case Else
@@ -59,7 +59,7 @@ Partial Public Class Frm_BelnoDex_Interface
 				txt_vco_to_ps_divider.Enabled = False
 				txt_vco_to_out_divider.Enabled = False
 				vco_to_out_divider = get_vco_to_out_divider()
-				vco_to_ps_divider = get_vco_to_ps_divider()
+				vco_to_ps_divider = Mod_ServiceRoutines.get_vco_to_ps_divider()
 
 				'load back the calculated values 
 				txt_vco_to_ps_divider.Text = CStr(vco_to_ps_divider)
@@ -118,7 +118,7 @@ Partial Public Class Frm_BelnoDex_Interface
 			' Otherwise the group's visibility follows the mode read from the chip. A zero mode
 			' also clears the main exact-frequency check box.
 			Dim exact_mode As Long = 0
-			get_exact_freq_mode(exact_mode)
+			Mod_REGSET_BELNODEX.get_exact_freq_mode(exact_mode)
 
 			If exact_mode <> 0 Then
 				GroupBox_exact_freq.Visible = True

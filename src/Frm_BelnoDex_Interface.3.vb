@@ -95,7 +95,7 @@ Partial Public Class Frm_BelnoDex_Interface
 
         CheckBox_Frac_Mode.CheckState = System.Windows.Forms.CheckState.Indeterminate
 
-        set_lockdet_en(True)
+        Mod_REGSET_BELNODEX.set_lockdet_en(True)
     End Sub
 #End Region
 
@@ -244,7 +244,7 @@ Partial Public Class Frm_BelnoDex_Interface
             ' R is read back from the registers and written again before the dividers are
             ' computed.
             Get_Rint_from_Reg_and_Update_Form(temp_raw)
-            set_RdivAndUseOrNot(temp_raw)
+            Mod_REGSET_BELNODEX.set_RdivAndUseOrNot(temp_raw)
 
             ' Registers are written only when GetDouble_from_TxtBox returns True.
             use_text_box_failure = GetDouble_from_TxtBox(vco_freq, txt_VCO_Frequency)
@@ -263,16 +263,16 @@ Partial Public Class Frm_BelnoDex_Interface
                 Calculate_fdiv_idiv(vco_freq, frac_mode, frac, intg, freq_err, 0, 0, 0)
 
                 If frac_mode Then
-                    set_intg_register(intg)
-                    set_frac_register(frac)
+                    Mod_REGSET_BELNODEX.set_intg_register(intg)
+                    Mod_REGSET_BELNODEX.set_frac_register(frac)
 
                     'check value of idiv in frac mode ratio for loss of signal
                     If intg < CURRENT_CHIP_INFO.MIN_VCODIV_RATIO + 4 Then
                         MsgBox("Minimum N limit = " & CStr(CURRENT_CHIP_INFO.MIN_VCODIV_RATIO + 4))
                     End If
                 Else
-                    set_frac_register(0)
-                    set_intg_register(intg)
+                    Mod_REGSET_BELNODEX.set_frac_register(0)
+                    Mod_REGSET_BELNODEX.set_intg_register(intg)
                     If intg < CURRENT_CHIP_INFO.MIN_VCODIV_RATIO Then
                         MsgBox("Minimum N limit = " & CStr(CURRENT_CHIP_INFO.MIN_VCODIV_RATIO))
                     End If
@@ -297,7 +297,7 @@ Partial Public Class Frm_BelnoDex_Interface
         Update_Main_Form_from_Regs()
 
         'update the diagram
-        Form_TALDAVEX70x_Diagram.Update_Form()
+        Form_TALDAVEX702_no_ext_prescaler_block_diagram.Update_Form()
     End Sub
 
     ''' <summary>
@@ -388,7 +388,7 @@ Partial Public Class Frm_BelnoDex_Interface
 
                 Case Else
                     REF_DIVRATIO = txt_Reference_Divider.Text
-                    set_RdivAndUseOrNot(REF_DIVRATIO)
+                    Mod_REGSET_BELNODEX.set_RdivAndUseOrNot(REF_DIVRATIO)
             End Select
 
             'add ref divider and update comparison freq

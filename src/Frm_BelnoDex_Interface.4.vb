@@ -298,7 +298,7 @@ Partial Public Class Frm_BelnoDex_Interface
         ' The divider must be stored before the comparison frequency is recalculated, because that
         ' calculation reads REF_DIVRATIO.
         Call GetLong_from_TxtBox(REF_DIVRATIO, False, txt_Reference_Divider, 0, 0, False)
-        Call set_RdivAndUseOrNot(REF_DIVRATIO)
+        Call Mod_REGSET_BELNODEX.set_RdivAndUseOrNot(REF_DIVRATIO)
         Call Calculate_COMP_freq_and_Update_Form()
 
         Dim Long_Rint As Long
@@ -313,7 +313,7 @@ Partial Public Class Frm_BelnoDex_Interface
         e.Cancel = Not TextBoxValidatingAction
         If TextBoxValidatingAction Then
             set_Rdiv_and_Update_Form()
-            Form_TALDAVEX70x_Diagram.Update_Form()
+            Form_TALDAVEX702_no_ext_prescaler_block_diagram.Update_Form()
         End If
     End Sub
 
@@ -323,7 +323,7 @@ Partial Public Class Frm_BelnoDex_Interface
         e.Cancel = Not TextBoxValidatingAction
         If TextBoxValidatingAction Then
             Calculate_COMP_freq_and_Update_Form()
-            Form_TALDAVEX70x_Diagram.Update_Form()
+            Form_TALDAVEX702_no_ext_prescaler_block_diagram.Update_Form()
         End If
     End Sub
 
@@ -358,7 +358,7 @@ Partial Public Class Frm_BelnoDex_Interface
                 End If
             Case Else
                 REF_DIVRATIO = txt_Reference_Divider.Text
-                Call set_RdivAndUseOrNot(REF_DIVRATIO)
+                Call Mod_REGSET_BELNODEX.set_RdivAndUseOrNot(REF_DIVRATIO)
         End Select
         Call Calculate_COMP_freq_and_Update_Form()
     End Sub
@@ -379,8 +379,8 @@ Partial Public Class Frm_BelnoDex_Interface
     ''' </summary>
     Public Sub Set_Frac_Mode()
         Call ReadWriteRegister_Comment("Set FRAC Mode - BEGIN ------------------------")
-        Call set_dsm_byp(False)
-        Call set_dsm_on(True)
+        Call Mod_REGSET_BELNODEX.set_dsm_byp(False)
+        Call Mod_REGSET_BELNODEX.set_dsm_on(True)
         Call ReadWriteRegister_Comment("Set FRAC Mode - END --------------------------")
     End Sub
     ''' <summary>
@@ -388,8 +388,8 @@ Partial Public Class Frm_BelnoDex_Interface
     ''' </summary>
     Public Sub Set_Intg_Mode()
         Call ReadWriteRegister_Comment("Set INTG Mode - BEGIN ------------------------")
-        Call set_dsm_byp(True)
-        Call set_dsm_on(False)
+        Call Mod_REGSET_BELNODEX.set_dsm_byp(True)
+        Call Mod_REGSET_BELNODEX.set_dsm_on(False)
         Call ReadWriteRegister_Comment("Set INTG Mode - END --------------------------")
     End Sub
 
@@ -397,8 +397,8 @@ Partial Public Class Frm_BelnoDex_Interface
         Dim dsm_on_state As Boolean
         Dim dsm_byp_state As Boolean
 
-        Call get_dsm_on(dsm_on_state)   ' checks if the DSM is ON
-        Call get_dsm_byp(dsm_byp_state) ' checks if the DSM is bypass
+        Call Mod_REGSET_BELNODEX.get_dsm_on(dsm_on_state)   ' checks if the DSM is ON
+        Call Mod_REGSET_BELNODEX.get_dsm_byp(dsm_byp_state) ' checks if the DSM is bypass
 
         ' Checked needs the DSM on and not bypassed, and unchecked needs it off and bypassed. On
         ' register set 5, bypass alone counts as integer mode. Any other mix shows Indeterminate.
@@ -423,7 +423,7 @@ Partial Public Class Frm_BelnoDex_Interface
         ' The mode is read into a Long. Any nonzero value becomes True when it is converted back
         ' to Boolean.
         LongHolder_get_exact_freq_mode_state = get_exact_freq_mode_state
-        Call get_exact_freq_mode(LongHolder_get_exact_freq_mode_state)
+        Call Mod_REGSET_BELNODEX.get_exact_freq_mode(LongHolder_get_exact_freq_mode_state)
         get_exact_freq_mode_state = LongHolder_get_exact_freq_mode_state
 
         If get_exact_freq_mode_state Then
@@ -546,7 +546,7 @@ Partial Public Class Frm_BelnoDex_Interface
 
         ' This form has no lock-detect enable and is treated as always enabled.
         If CURRENT_CHIP_INFO.GUI_FORM <> "DetailedSettingsC1201" Then
-            Call get_lockdet_en(lockdet_en)
+            Call Mod_REGSET_BELNODEX.get_lockdet_en(lockdet_en)
         Else
             lockdet_en = True
         End If
@@ -555,7 +555,7 @@ Partial Public Class Frm_BelnoDex_Interface
             Label_Check_Lock.Text = " DISABLED "
             Label_Check_Lock.BackColor = Color.DarkGray
         Else
-            Call get_lockstatus(lockstatus)
+            Call Mod_REGSET_BELNODEX.get_lockstatus(lockstatus)
             If lockstatus = True Then
                 Label_Check_Lock.Text = "  LOCKED   "
                 Label_Check_Lock.BackColor = Color.LightGreen

@@ -48,7 +48,7 @@ Partial Public Class Frm_BelnoDex_Interface
     Public Sub Get_Rint_from_Reg_and_Update_Form(Optional ByRef rdiv_from_reg As Long = 0)
         ' Stays 0 unless the prescaler branch below reads it. It is only used inside that branch.
         Dim pres_from_reg As Long = 0
-        Get_Rint(rdiv_from_reg)
+        Mod_REGSET_BELNODEX.Get_Rint(rdiv_from_reg)
         ' Assigning a Long to Text relies on implicit conversion, so the box shows the plain
         ' decimal divider.
         txt_Reference_Divider.Text = rdiv_from_reg
@@ -56,7 +56,7 @@ Partial Public Class Frm_BelnoDex_Interface
         ' for the same silicon falls through to Case Else and skips the prescaler.
         Select Case CURRENT_CHIP_INFO.PROD_ID
             Case "TALDAVEX6856LP4LE"
-                Get_Ref_Prescaler(pres_from_reg)
+                Mod_REGSET_BELNODEX.Get_Ref_Prescaler(pres_from_reg)
                 ' Only this part has a reference prescaler after the R divider, so the comparison
                 ' frequency divides by both. For example, XTAL_freq 50 with R 2 and prescaler 2
                 ' gives 50 / 2 / 2 = 12.5, in the same unit as XTAL_freq. VB's / always does

@@ -8,6 +8,16 @@ Imports System.Math
 ''' </summary>
 Public Class McmVcoSpiGui
 
+    ''' <summary>
+    ''' The VCO families, in the order of combo_Fixed_Freq's items.
+    ''' </summary>
+    Public Enum VCO_FAMILY
+        FIXED
+        TRI_BAND
+        WIDEBAND
+        WIDEBAND_3_3
+    End Enum
+
     Dim VCOREG(16, 9) As String
     ''' <summary>
     ''' One 9-character 0/1 string per register, bit 8 first: "000100000" means bit 5 set, value 32.

@@ -600,7 +600,7 @@ Module Mod_REGSET_703
         End If
 
         'bug in HW that can induce large disturbance if change Nfrac when output divider is acting
-        If CURRENT_CHIP_INFO.REGSET = CHIPTYPES.TALDAVEX704 Then
+        If CURRENT_CHIP_INFO.REGSET = REGSET_87797 Then
             Call vco_setcap(0, False)
         End If
 

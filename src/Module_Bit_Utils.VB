@@ -45,6 +45,9 @@ Module Module_Bit_Utils
     Function shl(ByVal inval As Long, ByVal shiftamount As Byte) As Long
         shl = inval * CLng(2 ^ shiftamount)
     End Function
+    Function shr(ByVal inval As Long, ByVal shiftamount As Byte) As Long
+        shr = inval >> shiftamount
+    End Function
     Sub set_bit(ByRef Source_long As Long, ByVal Bit_Index As Byte)
         'Turn on the bit specified by Bit_Index.
         Dim set_it As Long = 2 ^ Bit_Index
