@@ -571,4 +571,143 @@ Partial Public Class Frm_BelnoDex_Interface
         Call Check_Lock_and_Update_Form()
 
     End Sub
+
+    Private Sub RadioButton_ChipEn_RstB_Pin_1_Click(sender As Object, e As EventArgs) Handles RadioButton_ChipEn_RstB_Pin_1.Click
+        Call Set_ChipEn_RstB_Pin()
+    End Sub
+
+    Private Sub RadioButton_ChipEn_RstB_Pin_0_Click(sender As Object, e As EventArgs) Handles RadioButton_ChipEn_RstB_Pin_0.Click
+        Call Rst_ChipEn_RstB_Pin()
+    End Sub
+
+    ''' <summary>
+    ''' Get_synth_freq_from_reg_and_update_form enables the divider boxes and takes their values in
+    ''' override mode, and computes and shows them in auto mode.
+    ''' </summary>
+    Private Sub radio_divmode_Click(sender As Object, e As EventArgs) Handles radio_divmode_override.Click, radio_divmode_auto.Click
+        radio_divmode_auto.Checked = (sender Is radio_divmode_auto)
+        radio_divmode_override.Checked = (sender Is radio_divmode_override)
+        Call Get_synth_freq_from_reg_and_update_form()
+    End Sub
+
+    Private Sub CheckBox_DisableHistWhenSwitchWindow_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox_DisableHistWhenSwitchWindow.CheckedChanged
+        Disable_Hist_When_Switch_Windows = CheckBox_DisableHistWhenSwitchWindow.Checked
+    End Sub
+
+    ''' <summary>
+    ''' Several products share one chip ID, so the product dialog offers those whose CHIP_ID list
+    ''' holds the ID read from the chip, and the user chooses. The full lists are restored after.
+    ''' </summary>
+    Private Sub Select_CHIP_ID_Button_Click(sender As Object, e As EventArgs) Handles Select_CHIP_ID_Button.Click
+        Call Read_CHIP_ID(CHIP_ID_FROM_HW)
+        POPULATE_PROD_ID_COMBO_BOX_BY_CHIP_ID(Select_PROD_ID_Form.Select_PROD_ID_ComboBox)
+        Select_PROD_ID_Form.ComboBox_SELECT_PLL_VCO.Items.Clear()
+        Select_PROD_ID_Form.ComboBox_SELECT_STAND_ALONE_PLL.Items.Clear()
+        Select_PROD_ID_Form.ComboBox_SELECT_RF.Items.Clear()
+        Call PROD_ID_Initializations()
+        POPULATE_PROD_ID_COMBO_BOX(Select_PROD_ID_Form.Select_PROD_ID_ComboBox, PROD_CLASS_ENG)
+        POPULATE_PROD_ID_COMBO_BOX(Select_PROD_ID_Form.ComboBox_SELECT_PLL_VCO, PROD_CLASS_PLLVCO)
+        POPULATE_PROD_ID_COMBO_BOX(Select_PROD_ID_Form.ComboBox_SELECT_STAND_ALONE_PLL, PROD_CLASS_PLL)
+        POPULATE_PROD_ID_COMBO_BOX(Select_PROD_ID_Form.ComboBox_SELECT_RF, PROD_CLASS_RF)
+    End Sub
+
+#Region "TALDAVEX6856 RF output"
+    ''' <summary>
+    ''' The RF output divider of the TALDAVEX6856LP4LE is the low six bits of register 22, below
+    ''' the booster bits. Other parts have none.
+    ''' </summary>
+    Private Sub get_rf_divider_ratio_from_reg_and_populate_TextBox_rf_output_divider()
+        Dim reg22 As Long
+        Select Case CURRENT_CHIP_INFO.PROD_ID
+            Case "TALDAVEX6856LP4LE"
+                Call ReadRegister(22, reg22, "get RF output divider")
+                TextBox_rf_output_divider.Text = CStr(Get_Bit_Slice(reg22, 5, 0))
+        End Select
+    End Sub
+
+    Private Sub get_rf_prescaler_ratio_from_reg_and_populate_TextBox_vco_prescaler_e9301()
+        Dim ps_divider As Double
+        Select Case CURRENT_CHIP_INFO.PROD_ID
+            Case "TALDAVEX6856LP4LE"
+                Call Mod_REGSET_BELNODEX.get_vco_to_ps_divider(ps_divider)
+                TextBox_vco_prescaler_e9301.Text = CStr(ps_divider)
+        End Select
+    End Sub
+
+    Private Sub get_rf_output_power_control_from_Reg_and_Populate_ComboBox_Mixer_Power()
+        Dim gain_bits As Long
+        Select Case CURRENT_CHIP_INFO.PROD_ID
+            Case "TALDAVEX6856LP4LE"
+                Call Mod_REGSET_E9301.get_mixer_buffer_gain(gain_bits)
+                ComboBox_Mixer_Power.SelectedIndex = gain_bits
+        End Select
+    End Sub
+
+    ''' <summary>
+    ''' Writes the typed RF output divider with the power and boost settings shown, then refreshes
+    ''' the output frequency, which is divided by it.
+    ''' </summary>
+    Private Sub Button_set_rf_output_divider_Click(sender As Object, e As EventArgs) Handles Button_set_rf_output_divider.Click
+        Dim rf_divider As Long
+        If GetLong_from_TxtBox(rf_divider, False, TextBox_rf_output_divider, 1, 63, False) Then
+            Call Mod_REGSET_BELNODEX.set_vco_to_out_divider(rf_divider, CheckBox_div_boost, ComboBox_rf_pow_boos, ComboBox_Mixer_Power)
+            Call Get_synth_freq_from_reg_and_update_form()
+        End If
+    End Sub
+#End Region
+
+#Region "Windows opened from the main window"
+    Private Sub Button_TALDAVEX70x_Synth_Diagram_Click(sender As Object, e As EventArgs) Handles Button_TALDAVEX70x_Synth_Diagram.Click
+        Call Open_Block_Diagram()
+    End Sub
+
+    Private Sub Button_Frequency_Hop_Click(sender As Object, e As EventArgs) Handles Button_Frequency_Hop.Click
+        Form_Frequency_Hop.Show()
+        Form_Frequency_Hop.BringToFront()
+    End Sub
+
+    Private Sub Button_Ramp_GUI_Click(sender As Object, e As EventArgs) Handles Button_Ramp_GUI.Click
+        Form_Ramp_Main.Show()
+        Form_Ramp_Main.BringToFront()
+    End Sub
+
+    Private Sub Button_vco_gui_Click(sender As Object, e As EventArgs) Handles Button_vco_gui.Click
+        McmVcoSpiGui.Show()
+        McmVcoSpiGui.BringToFront()
+        McmVcoSpiGui.txtSynthReg.Text = 5
+    End Sub
+
+    Private Sub Button_Revision_History_Click(sender As Object, e As EventArgs) Handles Button_Revision_History.Click, AboutBelnoDexesizerInterfaceToolStripMenuItem.Click
+        Frm_TALDAVEX_Syth_Ver.Show()
+        Frm_TALDAVEX_Syth_Ver.BringToFront()
+    End Sub
+#End Region
+
+#Region "Register files"
+    Private Sub Button_LoadRegFile_Click(sender As Object, e As EventArgs) Handles Button_LoadRegFile.Click
+        Call ReadRegsFromFile()
+    End Sub
+
+    Private Sub Button_SaveRegFile_Click(sender As Object, e As EventArgs) Handles Button_SaveRegFile.Click
+        Dim Select_File As New SaveFileDialog
+
+        Select_File.Filter = "txt|*.txt"
+        Select_File.ShowDialog()
+        If Select_File.FileName = "" Then Exit Sub
+        My.Computer.FileSystem.WriteAllText(Select_File.FileName, _
+         Generic_RW_Regs.Get_RW_Regs_History_RegFileFormat, False, System.Text.Encoding.ASCII)
+    End Sub
+
+    ''' <summary>
+    ''' The Load button blinks until a register file is loaded.
+    ''' </summary>
+    Private Sub Timer_BLink_LoadRegFile_Tick(sender As Object, e As EventArgs) Handles Timer_BLink_LoadRegFile.Tick
+        If GLB_REG_FILE_LOADED Or Button_LoadRegFile.ForeColor = Color.Red Then
+            Button_LoadRegFile.ForeColor = Color.Black
+        Else
+            Button_LoadRegFile.ForeColor = Color.Red
+        End If
+        Timer_BLink_LoadRegFile.Enabled = Not GLB_REG_FILE_LOADED
+    End Sub
+#End Region
 End Class

@@ -461,4 +461,63 @@ Module Generic_RW_Regs
     End Sub
 #End Region
 
+#Region "Register File"
+    ''' <summary>
+    ''' The register-file format's revision: the first line of every saved file, checked on load.
+    ''' </summary>
+    Public Const REG_FILE_REVISION As Integer = 1
+
+    ''' <summary>
+    ''' Reads a file in the format of Get_RW_Regs_History_RegFileFormat and writes each
+    ''' "REG addr data[ // comment]" line to the chip in order; "//" lines are comments. Asks for
+    ''' the file unless FileName is given. A file of another revision, or a line that does not
+    ''' parse, is told to the user and nothing further is written. The VCO sub-system words written
+    ''' to register 5 (registers 2, 3 and 7) are kept for McmVcoSpiGui.update_vco_gui.
+    ''' </summary>
+    Public Function Read_Register_File(ByRef box As TextBox, ByVal revision As Integer, Optional ByVal FileName As String = "") As Boolean
+        Dim Lines As String = "", Line As String = "", Atom As String = "", Comment As String
+        Dim address As Long, data As Long
+
+        If Not Load_Stream_from_File(FileName, Lines) Then Return False
+        Get_Line(Lines, Line)
+        If Trim(Line) <> "REVISION " & revision Then
+            MsgBox(FileName & vbNewLine & "is not a register file of revision " & revision & ".")
+            Return False
+        End If
+        box.Text = FileName
+        existing_reg_file = FileName
+
+        While Get_Line(Lines, Line)
+            Comment = ""
+            If InStr(Line, "//") > 0 Then
+                Comment = Trim(Mid(Line, InStr(Line, "//") + 2))
+                Line = Left(Line, InStr(Line, "//") - 1)
+            End If
+            If Get_Atom(Line, Atom) Then
+                Try
+                    If Atom <> "REG" Then Throw New FormatException()
+                    Get_Atom(Line, Atom)
+                    address = CLng("&H" & Atom)
+                    Get_Atom(Line, Atom)
+                    data = CLng("&H" & Atom)
+                    If Line <> "" Or address > 255 Then Throw New FormatException()
+                Catch ex As Exception
+                    MsgBox("Register file line not understood:" & vbNewLine & Atom & " " & Line)
+                    Return False
+                End Try
+                WriteRegister(CByte(address), data, Comment)
+                If address = 5 Then
+                    Select Case (data >> 3) And &HF
+                        Case 2 : GLB_VCO_DISPLAY_REG_CONTENT(0) = Hex(data)
+                        Case 3 : GLB_VCO_DISPLAY_REG_CONTENT(1) = Hex(data)
+                        Case 7 : GLB_VCO_DISPLAY_REG_CONTENT(2) = Hex(data)
+                    End Select
+                End If
+            End If
+        End While
+        GLB_REG_FILE_LOADED = True
+        Return True
+    End Function
+#End Region
+
 End Module
