@@ -339,6 +339,27 @@ cmd_reg_2930_write_error:
 
     End Sub
 
+    Private Sub save_romfile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles save_romfile.Click
+        Dim FileName As String = ""
+        Save_Stream_to_File(FileName, edit_rom_box.Text)
+    End Sub
+
+    ''' <summary>
+    ''' The loaded text goes into the edit box, whose TextChanged compiles or assembles it.
+    ''' </summary>
+    Private Sub load_romfile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles load_romfile.Click
+        Dim FileName As String = ""
+        Dim Stream As String = ""
+        If Load_Stream_from_File(FileName, Stream) Then edit_rom_box.Text = Stream
+    End Sub
+
+    ''' <summary>
+    ''' Copies the code disassembled by Read All into the edit box.
+    ''' </summary>
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        edit_rom_box.Text = rom_read_asm.Text
+    End Sub
+
     Private Sub EFROM_interface_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         glb_toolTip = New ToolTip()
