@@ -169,7 +169,8 @@ static int sen_of(channel *c)
 
 static void reply(channel *c, uint8_t b)
 {
-    c->rx[c->nrx++] = b;
+    if (c->nrx < (int)sizeof c->rx)
+        c->rx[c->nrx++] = b;
 }
 
 /* Length of the command at p (n bytes at hand), or 0 when more bytes must come first. */
