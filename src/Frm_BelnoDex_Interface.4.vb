@@ -595,6 +595,19 @@ Partial Public Class Frm_BelnoDex_Interface
     End Sub
 
     ''' <summary>
+    ''' LO_SEL and LO_2_EN drive the GPIO pins AD5 and AD6, which set_ad4_ad7_checkbox reads back.
+    ''' </summary>
+    Private Sub CheckBox_LO_SEL_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox_LO_SEL.CheckedChanged
+        Call USB_AD5()
+        Call Write_AD5_AD6_on_USB_READ(CInt(CheckBox_LO_SEL.Checked))
+    End Sub
+
+    Private Sub CheckBox_LO_2_EN_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox_LO_2_EN.CheckedChanged
+        Call USB_AD6()
+        Call Write_AD5_AD6_on_USB_READ(CInt(CheckBox_LO_2_EN.Checked))
+    End Sub
+
+    ''' <summary>
     ''' Several products share one chip ID, so the product dialog offers those whose CHIP_ID list
     ''' holds the ID read from the chip, and the user chooses. The full lists are restored after.
     ''' </summary>
