@@ -4,32 +4,6 @@
 ''' </summary>
 Public Class UsbTests
 
-    ''' <summary>
-    ''' Sets the stand-in's settings and opens the board as the program's start does. A form the
-    ''' open shows (the device chooser) is handed to chooser once its dialog loop runs.
-    ''' </summary>
-    Private Function Open_Board(ByVal chip_id As String, Optional ByVal devices As String = "2", Optional ByVal regs As String = "", Optional ByVal chooser As Action(Of FTDI_Form_Summary) = Nothing) As Boolean
-        Environment.SetEnvironmentVariable("BELNODEX_STUB_CHIP_ID", chip_id)
-        Environment.SetEnvironmentVariable("BELNODEX_STUB_DEVICES", devices)
-        Environment.SetEnvironmentVariable("BELNODEX_STUB_REGS", regs)
-        Environment.SetEnvironmentVariable("BELNODEX_STUB_SERIAL", "FT55TEST")
-        FT_LAYER_0_MSGBOX_ENABLE = False
-        INTERFACE_NONE = False
-        FTDI_Close_Device(Handle_USB_SynthBoard, "")
-        SerNo_USB_SynthBoard = ""
-        Dim t As New Timer With {.Interval = 50}
-        AddHandler t.Tick, Sub()
-                               Dim f = Application.OpenForms.OfType(Of FTDI_Form_Summary)().FirstOrDefault()
-                               If f IsNot Nothing Then
-                                   t.Stop()
-                                   chooser(f)
-                               End If
-                           End Sub
-        If chooser IsNot Nothing Then t.Start()
-        Open_Board = Generic_RW_Regs_Init()
-        t.Dispose()
-    End Function
-
     <Fact>
     Public Sub Start_Reads_Chip_ID_And_Registers_Read_Back_In_TALDAVEX_Mode()
         Dim data As Long
