@@ -29,4 +29,22 @@ Module TestBoard
         t.Dispose()
     End Function
 
+    ''' <summary>
+    ''' Runs act while a timer closes every message box it shows, and returns their texts.
+    ''' </summary>
+    Public Function Closing_MsgBoxes(ByVal act As Action) As List(Of String)
+        Dim texts As New List(Of String)
+        Dim t As New Timer With {.Interval = 50}
+        AddHandler t.Tick, Sub()
+                               For Each box In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.GetType().Name = "MessageBoxForm").ToList()
+                                   texts.Add(CStr(box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(box)))
+                                   box.Close()
+                               Next
+                           End Sub
+        t.Start()
+        act()
+        t.Dispose()
+        Closing_MsgBoxes = texts
+    End Function
+
 End Module
