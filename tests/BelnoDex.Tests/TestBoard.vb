@@ -47,4 +47,20 @@ Module TestBoard
         Closing_MsgBoxes = texts
     End Function
 
+    ''' <summary>
+    ''' Runs act while a timer answers every file dialog it shows with file_name.
+    ''' </summary>
+    Public Sub Answering_FileDialogs(ByVal file_name As String, ByVal act As Action)
+        Dim t As New Timer With {.Interval = 50}
+        AddHandler t.Tick, Sub()
+                               For Each dlg In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.GetType().Name = "DialogForm").ToList()
+                                   dlg.Controls.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = file_name
+                                   dlg.Controls.OfType(Of Button)().First(Function(b) b.Text = "Save" Or b.Text = "Open").PerformClick()
+                               Next
+                           End Sub
+        t.Start()
+        act()
+        t.Dispose()
+    End Sub
+
 End Module
