@@ -224,7 +224,7 @@ Partial Public Class Frm_BelnoDex_Interface
 	End Sub
 
 	Private Sub update_exact_frequency()
-
+		Call Get_Exact_Mode_from_Regs_and_update_form()
 	End Sub
 
 	Private Sub Configure_Rst_Button()
