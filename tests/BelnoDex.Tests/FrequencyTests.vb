@@ -89,10 +89,16 @@ Public Class FrequencyTests
     Public Sub Exact_Channel_Spacing_Mode_Writes_Channel_Count()
         Dim f = Main_Form("3010")
         f.change_vco_freq()
-        f.CheckBox_main_exact_freq.Checked = True
         Exact_Freq_Manual_Mode = False
         Exact_Freq_Abs_Freq_Mode = False
-        Exact_Freq_Ch_Spacing_Mode = True
+        Exact_Freq_Ch_Spacing_Mode = False
+        ' clicking the exact-frequency box opens the menu, where the mode is chosen
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.CheckBox_main_exact_freq, {EventArgs.Empty})
+        Dim menu = BelnoDex.My.MyProject.Forms.Form_Exact_Frequency_Menu
+        Assert.True(f.CheckBox_main_exact_freq.Checked)
+        Assert.True(menu.Visible)
+        menu.RadioButton_Ch_Spacing_Mode.Checked = True
+        menu.Close()
         f.txt_Freq_Step.Text = "5"
         History_INIT()
         f.change_vco_freq()
