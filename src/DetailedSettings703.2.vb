@@ -251,7 +251,7 @@ L0:     Call OnErrorEvent()
 L0:     Call OnErrorEvent()
     End Sub
 
-    Private Sub cmd_reg_03_write_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmd_reg_03_write_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd_reg_03_write.Click
         Dim reg3_internal As Long
         reg3_internal = 0
         ' CLng reads the box as decimal, which matches the decimal text the read places there.
