@@ -274,7 +274,7 @@ ExitWithErr:
         EFROM_interface.BringToFront()
     End Sub
 
-    Private Sub cmd_form1_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cmd_form1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmd_open_Main.Click
         Frm_BelnoDex_Interface.Show()
     End Sub
 
@@ -437,5 +437,167 @@ ExitWithErr:
         If reg08_20.Checked = True Then data = data Or (1 << 20)
         If reg08_21.Checked = True Then data = data Or (1 << 21)
         WriteRegister(8, data, "")
+    End Sub
+
+    Private Sub reg_12_read_and_update_form()
+        Dim data As ULong
+        ReadRegister(12, data, "")
+        reg12_13_to_0.Text = Str(Get_Bit_Slice(data, 13, 0))
+    End Sub
+    Private Sub cmd_reg_12_read_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cmd_reg_12_read.Click
+        reg_12_read_and_update_form()
+    End Sub
+
+    Private Sub cmd_reg_12_write_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cmd_reg_12_write.Click
+        Dim data As Integer
+        ' 2^14 - 1 = 16383 is the largest 14-bit value.
+        GetLong_from_MaskedTxtBox(data, False, reg12_13_to_0, 0, (2 ^ 14) - 1, False)
+        WriteRegister(12, data, "")
+    End Sub
+
+    Private Sub reg_14_read_and_update_form()
+        Dim data As ULong
+        ReadRegister(14, data, "")
+        reg14_0.Checked = Get_Bit_Slice(data, 0, 0)
+        reg14_1.Checked = Get_Bit_Slice(data, 1, 1)
+        reg14_3_to_2.SelectedIndex = Get_Bit_Slice(data, 3, 2)
+        reg14_4.Checked = Get_Bit_Slice(data, 4, 4)
+        reg14_5.Checked = Get_Bit_Slice(data, 5, 5)
+        reg14_6.Checked = Get_Bit_Slice(data, 6, 6)
+        reg14_7.Checked = Get_Bit_Slice(data, 7, 7)
+        reg14_9_to_8.SelectedIndex = Get_Bit_Slice(data, 9, 8)
+        reg14_10.Checked = Get_Bit_Slice(data, 10, 10)
+        reg14_11.Checked = Get_Bit_Slice(data, 11, 11)
+        reg14_12.Checked = Get_Bit_Slice(data, 12, 12)
+        reg14_13.Checked = Get_Bit_Slice(data, 13, 13)
+        reg14_14.Checked = Get_Bit_Slice(data, 14, 14)
+    End Sub
+    Private Sub cmd_reg_14_read_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cmd_reg_14_read.Click
+        reg_14_read_and_update_form()
+    End Sub
+
+    Private Sub cmd_reg_14_write_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cmd_reg_14_write.Click
+        ' Bits 15 and up have no control, so every write sends them as 0.
+        Dim data As Integer
+        data = 0
+        If reg14_0.Checked = True Then data = data Or (1 << 0)
+        If reg14_1.Checked = True Then data = data Or (1 << 1)
+        data = data Or reg14_3_to_2.SelectedIndex << 2
+        If reg14_4.Checked = True Then data = data Or (1 << 4)
+        If reg14_5.Checked = True Then data = data Or (1 << 5)
+        If reg14_6.Checked = True Then data = data Or (1 << 6)
+        If reg14_7.Checked = True Then data = data Or (1 << 7)
+        data = data Or reg14_9_to_8.SelectedIndex << 8
+        If reg14_10.Checked = True Then data = data Or (1 << 10)
+        If reg14_11.Checked = True Then data = data Or (1 << 11)
+        If reg14_12.Checked = True Then data = data Or (1 << 12)
+        If reg14_13.Checked = True Then data = data Or (1 << 13)
+        If reg14_14.Checked = True Then data = data Or (1 << 14)
+        WriteRegister(14, data, "")
+    End Sub
+
+    Private Sub reg_15_read_and_update_form()
+        Dim data As ULong
+        ReadRegister(15, data, "")
+        reg15_4_to_0.SelectedIndex = Get_Bit_Slice(data, 4, 0)
+        reg15_5.Checked = Get_Bit_Slice(data, 5, 5)
+        reg15_6.Checked = Get_Bit_Slice(data, 6, 6)
+        reg15_7.Checked = Get_Bit_Slice(data, 7, 7)
+        reg15_8.Checked = Get_Bit_Slice(data, 8, 8)
+        reg15_9.Checked = Get_Bit_Slice(data, 9, 9)
+    End Sub
+    Private Sub cmd_reg_15_read_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cmd_reg_15_read.Click
+        reg_15_read_and_update_form()
+    End Sub
+
+    Private Sub cmd_reg_15_write_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cmd_reg_15_write.Click
+        ' Bits 4 to 0 come from the list and bits 9 to 5 from check boxes; bits 10 and up go as 0.
+        Dim data As Integer
+        data = 0
+        data = data Or reg15_4_to_0.SelectedIndex << 0
+        If reg15_5.Checked = True Then data = data Or (1 << 5)
+        If reg15_6.Checked = True Then data = data Or (1 << 6)
+        If reg15_7.Checked = True Then data = data Or (1 << 7)
+        If reg15_8.Checked = True Then data = data Or (1 << 8)
+        If reg15_9.Checked = True Then data = data Or (1 << 9)
+        WriteRegister(15, data, "")
+    End Sub
+
+    ''' <summary>
+    ''' Reads the read-only registers 18 to 20 (12h-14h) together, as their one "Read All" button
+    ''' shows them.
+    ''' </summary>
+    Private Sub reg_18_read_and_update_form()
+        Dim data As ULong
+        ReadRegister(18, data, "")
+        reg18_0.Checked = Get_Bit_Slice(data, 0, 0)
+        reg18_1.Checked = Get_Bit_Slice(data, 1, 1)
+        ReadRegister(19, data, "")
+        reg19_15_to_0.Text = Str(Get_Bit_Slice(data, 15, 0))
+        reg19_16.Checked = Get_Bit_Slice(data, 16, 16)
+        ReadRegister(20, data, "")
+        reg20_2_to_0.Text = Str(Get_Bit_Slice(data, 2, 0))
+        reg20_3.Checked = Get_Bit_Slice(data, 3, 3)
+    End Sub
+    Private Sub cmd_reg_18_read_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cmd_reg_18_read.Click
+        reg_18_read_and_update_form()
+    End Sub
+
+    ''' <summary>
+    ''' The BEGIN and END comments mark the block in the register history.
+    ''' </summary>
+    Public Sub Read_All_Regs_and_Update_Form()
+        ReadWriteRegister_Comment(Text & " - Read_All_Regs_and_Update_Form - BEGIN ------")
+        reg_01_read_and_update_form()
+        reg_02_read_and_update_form()
+        reg_03_read_and_update_form()
+        reg_04_read_and_update_form()
+        reg_05_read_and_update_form()
+        reg_06_read_and_update_form()
+        reg_07_read_and_update_form()
+        reg_08_read_and_update_form()
+        reg_09_read_and_update_form()
+        reg_11_read_and_update_form()
+        reg_12_read_and_update_form()
+        reg_14_read_and_update_form()
+        reg_15_read_and_update_form()
+        reg_18_read_and_update_form()
+        ReadWriteRegister_Comment(Text & " - Read_All_Regs_and_Update_Form - END --------")
+    End Sub
+
+    ''' <summary>
+    ''' The history flag is saved first and restored last, so forcing it on for the refresh leaves
+    ''' the earlier setting in place.
+    ''' </summary>
+    Private Sub Activate_97318()
+        Dim hist_state As Boolean
+        hist_state = DISABLE_RW_REGS_HISTORY
+        If Frm_BelnoDex_Interface.Disable_Hist_When_Switch_Windows = True Then DISABLE_RW_REGS_HISTORY = True
+        ReadWriteRegister_Comment(Text & " Activated - BEGIN ------")
+        Read_All_Regs_and_Update_Form()
+        ReadWriteRegister_Comment(Text & " Activated - END --------")
+        DISABLE_RW_REGS_HISTORY = hist_state
+    End Sub
+
+    Private Sub cmdVcoSpiGui_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cmdVcoSpiGui.Click
+        McmVcoSpiGui.Show()
+        McmVcoSpiGui.BringToFront()
+        McmVcoSpiGui.txtSynthReg.Text = "5"
+    End Sub
+
+    Private Sub chkAutoLeakAdj_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles chkAutoLeakAdj.CheckedChanged
+        ' Empty or non-numeric cycle text is replaced with "0.0" before it goes to set_leak_auto.
+        If Not IsNumeric(txtVCOcycles.Text) Or txtVCOcycles.Text = "" Then txtVCOcycles.Text = "0.0"
+        ' Register 9 is reread either way, so the form shows what set_leak_auto left in it.
+        Mod_REGSET_BELNODEX.set_leak_auto(chkAutoLeakAdj.Checked, txtVCOcycles.Text)
+        reg_09_read_and_update_form()
+    End Sub
+
+    ''' <summary>
+    ''' Clears both the stored history and the text shown in the history window.
+    ''' </summary>
+    Private Sub Button_Clear_Reg_History_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button_Clear_Reg_History.Click
+        History_INIT()
+        History_RW_Regs_Form.TextBox_History_RW_Regs.Text = ""
     End Sub
 End Class

@@ -378,7 +378,7 @@ errhandler:
         WriteRegister_tmp = 1
     End Function
 
-    Private Sub cmd_form1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmd_form1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd_open_Main.Click
         Frm_BelnoDex_Interface.Show()
     End Sub
 
