@@ -20,7 +20,7 @@ Public Class DetailedWindowsATests
     End Sub
 
     <Fact>
-    Public Sub Window_97318_Writes_Registers_12_And_14_Reads_Them_Back_And_Clears_The_History()
+    Public Sub Window_97318_Writes_Registers_12_And_14_Reads_Them_Back_Clears_The_History_And_Opens_The_VCO_Window()
         Assert.True(Open_Board("97318"))
         RW_Regs_TALDAVEX_Mode_USB("")
         Open_Window("TALDAVEX704RLP4E")
@@ -46,6 +46,11 @@ Public Class DetailedWindowsATests
 
         w.Button_Clear_Reg_History.PerformClick()
         Assert.Equal("", Get_RW_Regs_History(0, False))
+        w.cmdVcoSpiGui.PerformClick()
+        Dim vco = BelnoDex.My.MyProject.Forms.McmVcoSpiGui
+        Assert.True(vco.Visible)
+        Assert.Equal("5", vco.txtSynthReg.Text)
+        vco.Close()
         w.Close()
     End Sub
 
