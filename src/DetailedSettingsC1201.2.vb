@@ -206,6 +206,10 @@ L0:
         TextBoxReg5.Text = Hex(Get_Bit_Slice(reg05, 15, 0))
     End Sub
 
+    Private Sub cmd_reg_05_read_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd_reg_05_read.Click
+        reg_05_read_and_update_form()
+    End Sub
+
     Private Sub cmd_reg_05_write_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd_reg_05_write.Click
         Dim reg05_refdiv As Integer
 

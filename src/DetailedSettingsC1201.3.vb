@@ -199,6 +199,26 @@ ErrHandler:
         reg_11_read_and_update_form()
     End Sub
 
+    Private Sub cmd_reg_11_write_Click(sender As Object, e As System.EventArgs) Handles cmd_reg_11_write.Click
+        Dim regVal As Integer = 0
+
+        ' Bits 7, 8 and 19 have no controls and are written as 0.
+        regVal = regVal Or (reg11_2_to_0.SelectedIndex << 0)
+        If reg11_3.Checked Then regVal = regVal Or 1 << 3
+        If reg11_4.Checked Then regVal = regVal Or 1 << 4
+        If reg11_5.Checked Then regVal = regVal Or 1 << 5
+        If reg11_6.Checked Then regVal = regVal Or 1 << 6
+        If reg11_9.Checked Then regVal = regVal Or 1 << 9
+        If reg11_10.Checked Then regVal = regVal Or 1 << 10
+        If reg11_11.Checked Then regVal = regVal Or 1 << 11
+        regVal = regVal Or (reg11_14_to_12.SelectedIndex << 12)
+        regVal = regVal Or (reg11_16_to_15.SelectedIndex << 15)
+        regVal = regVal Or (reg11_18_to_17.SelectedIndex << 17)
+        regVal = regVal Or (reg11_21_to_20.SelectedIndex << 20)
+
+        WriteRegister(11, regVal, "")
+    End Sub
+
     Private Sub reg_12_read_and_update_form()
         Dim regAddress As Byte = 12
         Dim regVal As ULong
@@ -293,7 +313,7 @@ ErrHandler:
         TextBoxReg13h.Text = Hex(Get_Bit_Slice(regVal, 16, 0))
     End Sub
 
-    Private Sub cmd_reg_16_read_Click(sender As Object, e As System.EventArgs)
+    Private Sub cmd_reg_16_read_Click(sender As Object, e As System.EventArgs) Handles cmd_reg_16_read.Click
         reg_16_read_and_update_form()
     End Sub
 
@@ -526,6 +546,127 @@ ErrHandler:
         If reg24_14.Checked Then regVal = regVal Or 1 << 14
 
         WriteRegister(24, regVal, "")
+    End Sub
+
+    Private Sub reg_25_read_and_update_form()
+        Dim regAddress As Byte = 25
+        Dim regVal As ULong
+
+        ReadRegister(regAddress, regVal, "")
+
+        reg25_0.Checked = Get_Bit_Slice(regVal, 0, 0)
+        reg25_1.Checked = Get_Bit_Slice(regVal, 1, 1)
+        reg25_2.Checked = Get_Bit_Slice(regVal, 2, 2)
+        reg25_3.Checked = Get_Bit_Slice(regVal, 3, 3)
+        reg25_4.Checked = Get_Bit_Slice(regVal, 4, 4)
+        reg25_5.Checked = Get_Bit_Slice(regVal, 5, 5)
+        reg25_6.Checked = Get_Bit_Slice(regVal, 6, 6)
+        reg25_7.Checked = Get_Bit_Slice(regVal, 7, 7)
+        reg25_8.Checked = Get_Bit_Slice(regVal, 8, 8)
+        reg25_9.Checked = Get_Bit_Slice(regVal, 9, 9)
+        reg25_10.Checked = Get_Bit_Slice(regVal, 10, 10)
+        reg25_11.Checked = Get_Bit_Slice(regVal, 11, 11)
+        reg25_12.Checked = Get_Bit_Slice(regVal, 12, 12)
+        reg25_13.Checked = Get_Bit_Slice(regVal, 13, 13)
+        reg25_14.Checked = Get_Bit_Slice(regVal, 14, 14)
+        reg25_15.Checked = Get_Bit_Slice(regVal, 15, 15)
+        TextBoxReg19h.Text = Hex(Get_Bit_Slice(regVal, 15, 0))
+    End Sub
+
+    Private Sub cmd_reg_25_read_Click(sender As Object, e As System.EventArgs) Handles cmd_reg_25_read.Click
+        reg_25_read_and_update_form()
+    End Sub
+
+    Private Sub cmd_reg_25_write_Click(sender As Object, e As System.EventArgs) Handles cmd_reg_25_write.Click
+        Dim regVal As Integer = 0
+
+        ' One check box per bit, 15..0; higher bits are written as 0.
+        If reg25_0.Checked Then regVal = regVal Or 1 << 0
+        If reg25_1.Checked Then regVal = regVal Or 1 << 1
+        If reg25_2.Checked Then regVal = regVal Or 1 << 2
+        If reg25_3.Checked Then regVal = regVal Or 1 << 3
+        If reg25_4.Checked Then regVal = regVal Or 1 << 4
+        If reg25_5.Checked Then regVal = regVal Or 1 << 5
+        If reg25_6.Checked Then regVal = regVal Or 1 << 6
+        If reg25_7.Checked Then regVal = regVal Or 1 << 7
+        If reg25_8.Checked Then regVal = regVal Or 1 << 8
+        If reg25_9.Checked Then regVal = regVal Or 1 << 9
+        If reg25_10.Checked Then regVal = regVal Or 1 << 10
+        If reg25_11.Checked Then regVal = regVal Or 1 << 11
+        If reg25_12.Checked Then regVal = regVal Or 1 << 12
+        If reg25_13.Checked Then regVal = regVal Or 1 << 13
+        If reg25_14.Checked Then regVal = regVal Or 1 << 14
+        If reg25_15.Checked Then regVal = regVal Or 1 << 15
+
+        WriteRegister(25, regVal, "")
+    End Sub
+
+    Private Sub reg_26_read_and_update_form()
+        Dim regAddress As Byte = 26
+        Dim regVal As ULong
+
+        ReadRegister(regAddress, regVal, "")
+        ' All 24 bits, in hex.
+        reg26_23_to_0.Text = Hex(Get_Bit_Slice(regVal, 23, 0))
+        TextBoxReg1Ah.Text = Hex(Get_Bit_Slice(regVal, 23, 0))
+    End Sub
+
+    Private Sub cmd_reg_26_read_Click(sender As Object, e As System.EventArgs) Handles cmd_reg_26_read.Click
+        reg_26_read_and_update_form()
+    End Sub
+
+    Private Sub cmd_reg_26_write_Click(sender As Object, e As System.EventArgs) Handles cmd_reg_26_write.Click
+        Dim regVal As Long = 0
+
+        ' The box holds hex digits, as the read shows them; the bounds are the 24 bits.
+        GetLong_from_TxtBox(regVal, True, reg26_23_to_0, &H0, &HFFFFFF, False)
+
+        WriteRegister(26, regVal, "")
+    End Sub
+
+    ''' <summary>
+    ''' Reads every register that has controls on this window, in address order, between BEGIN and
+    ''' END lines in the history. Register 16's routine also reads 17, 18 and 19.
+    ''' </summary>
+    Public Sub Read_All_Regs_and_Update_Form()
+        ReadWriteRegister_Comment(Me.Text & " - Read_All_Regs_and_Update_Form - BEGIN ------")
+        reg_01_read_and_update_form()
+        reg_02_read_and_update_form()
+        reg_03_read_and_update_form()
+        reg_04_read_and_update_form()
+        reg_05_read_and_update_form()
+        reg_06_read_and_update_form()
+        reg_07_read_and_update_form()
+        reg_08_read_and_update_form()
+        reg_09_read_and_update_form()
+        reg_10_read_and_update_form()
+        reg_11_read_and_update_form()
+        reg_12_read_and_update_form()
+        reg_15_read_and_update_form()
+        reg_16_read_and_update_form()
+        reg_20_read_and_update_form()
+        reg_21_read_and_update_form()
+        reg_22_read_and_update_form()
+        reg_23_read_and_update_form()
+        reg_24_read_and_update_form()
+        reg_25_read_and_update_form()
+        reg_26_read_and_update_form()
+        ReadWriteRegister_Comment(Me.Text & " - Read_All_Regs_and_Update_Form - END --------")
+    End Sub
+
+    Private Sub cmd_read_all_Click(sender As Object, e As System.EventArgs) Handles cmd_read_all.Click
+        Read_All_Regs_and_Update_Form()
+    End Sub
+
+    Private Sub Button_Clear_Reg_History_Click(sender As Object, e As System.EventArgs) Handles Button_Clear_Reg_History.Click
+        ' Clears the stored history and the history window's text together.
+        History_INIT()
+        History_RW_Regs_Form.TextBox_History_RW_Regs.Text = ""
+    End Sub
+
+    Private Sub cmd_open_Main_Click(sender As Object, e As System.EventArgs) Handles cmd_open_Main.Click
+        Frm_BelnoDex_Interface.Show()
+        Frm_BelnoDex_Interface.BringToFront()
     End Sub
 
 End Class
