@@ -29,4 +29,38 @@ Module TestBoard
         t.Dispose()
     End Function
 
+    ''' <summary>
+    ''' Runs act while a timer closes every message box it shows, and returns their texts.
+    ''' </summary>
+    Public Function Closing_MsgBoxes(ByVal act As Action) As List(Of String)
+        Dim texts As New List(Of String)
+        Dim t As New Timer With {.Interval = 50}
+        AddHandler t.Tick, Sub()
+                               For Each box In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.GetType().Name = "MessageBoxForm").ToList()
+                                   texts.Add(CStr(box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(box)))
+                                   box.Close()
+                               Next
+                           End Sub
+        t.Start()
+        act()
+        t.Dispose()
+        Closing_MsgBoxes = texts
+    End Function
+
+    ''' <summary>
+    ''' Runs act while a timer answers every file dialog it shows with file_name.
+    ''' </summary>
+    Public Sub Answering_FileDialogs(ByVal file_name As String, ByVal act As Action)
+        Dim t As New Timer With {.Interval = 50}
+        AddHandler t.Tick, Sub()
+                               For Each dlg In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.GetType().Name = "DialogForm").ToList()
+                                   dlg.Controls.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = file_name
+                                   dlg.Controls.OfType(Of Button)().First(Function(b) b.Text = "Save" Or b.Text = "Open").PerformClick()
+                               Next
+                           End Sub
+        t.Start()
+        act()
+        t.Dispose()
+    End Sub
+
 End Module
