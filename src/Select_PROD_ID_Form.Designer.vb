@@ -109,7 +109,7 @@ Partial Class Select_PROD_ID_Form
     '
     Me.Btn_Select_PROD_ID.Location = New System.Drawing.Point(12, 229)
     Me.Btn_Select_PROD_ID.Name = "Btn_Select_PROD_ID"
-    Me.Btn_Select_PROD_ID.Size = New System.Drawing.Size(241, 23)
+    Me.Btn_Select_PROD_ID.Size = New System.Drawing.Size(241, 27)
     Me.Btn_Select_PROD_ID.TabIndex = 8
     Me.Btn_Select_PROD_ID.Text = "Select"
     Me.Btn_Select_PROD_ID.UseVisualStyleBackColor = True
@@ -119,7 +119,7 @@ Partial Class Select_PROD_ID_Form
     Me.AcceptButton = Me.Btn_Select_PROD_ID
     Me.AutoScaleDimensions = New System.Drawing.SizeF(8.0!, 17.0!)
     Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-    Me.ClientSize = New System.Drawing.Size(265, 264)
+    Me.ClientSize = New System.Drawing.Size(265, 270)
     Me.Controls.Add(Me.Btn_Select_PROD_ID)
     Me.Controls.Add(Me.ComboBox_SELECT_RF)
     Me.Controls.Add(Me.Label_RF)
