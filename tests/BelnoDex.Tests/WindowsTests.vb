@@ -62,7 +62,6 @@ Public Class SpiWindowTests
     <Fact>
     Public Sub Write_Read_Verify_And_Address_Over_255_Refused()
         Dim data As Long
-        Dim boxes As Integer = 0
         Assert.True(Open_Board("97375"))
         RW_Regs_TALDAVEX_Mode_USB("")
         DISABLE_RW_REGS_HISTORY = False
@@ -92,18 +91,10 @@ Public Class SpiWindowTests
         Assert.Equal(Drawing.Color.PowderBlue, s.Txt_Data_Read.BackColor)
         ' An address over FF is refused with a message box and nothing is written
         History_INIT()
-        Dim t As New Timer With {.Interval = 50}
-        AddHandler t.Tick, Sub()
-                               For Each m In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.GetType().Name.Contains("MessageBox")).ToList()
-                                   boxes += 1
-                                   m.Close()
-                               Next
-                           End Sub
-        t.Start()
         s.Txt_Addr_Write.Text = "100"
-        s.Btn_Write.PerformClick()
-        t.Dispose()
-        Assert.Equal(1, boxes)
+        Dim texts = Closing_MsgBoxes(Sub() s.Btn_Write.PerformClick())
+        Assert.Single(texts)
+        Assert.StartsWith("Input or operation not accepted.", texts(0))
         Assert.Equal("", Get_RW_Regs_History(0, False))
     End Sub
 
