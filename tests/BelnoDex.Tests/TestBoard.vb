@@ -30,6 +30,37 @@ Module TestBoard
     End Function
 
     ''' <summary>
+    ''' Runs the main window's start (its Load) on the stand-in with chip_id, choosing
+    ''' product in the product dialog as the user does.
+    ''' </summary>
+    Public Function Start(ByVal chip_id As String, ByVal product As String, Optional ByRef offered As String = "") As Frm_BelnoDex_Interface
+        Dim f = BelnoDex.My.MyProject.Forms.Frm_BelnoDex_Interface
+        Dim listed As String = ""
+        Assert.True(Open_Board(chip_id, regs:="2=1,7=8"))
+        FTDI_Close_Device(Handle_USB_SynthBoard, "")
+        History_INIT()
+        Dim t As New Timer With {.Interval = 50}
+        AddHandler t.Tick, Sub()
+                               Dim d = BelnoDex.My.MyProject.Forms.Select_PROD_ID_Form
+                               If d.Visible Then
+                                   t.Stop()
+                                   listed = String.Join(" ", d.Select_PROD_ID_ComboBox.Items.Cast(Of String)())
+                                   d.Select_PROD_ID_ComboBox.SelectedItem = product
+                                   d.Btn_Select_PROD_ID.PerformClick()
+                               End If
+                           End Sub
+        t.Start()
+        ' The first Show runs Load, which is the start; later starts run it again
+        Assert.Empty(Closing_MsgBoxes(Sub()
+                                          If f.Created Then f.Initialize_Setup()
+                                          f.Show()
+                                      End Sub))
+        t.Dispose()
+        offered = listed
+        Return f
+    End Function
+
+    ''' <summary>
     ''' Runs act while a timer closes every message box it shows, and returns their texts.
     ''' </summary>
     Public Function Closing_MsgBoxes(ByVal act As Action) As List(Of String)
