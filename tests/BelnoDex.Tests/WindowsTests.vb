@@ -183,6 +183,27 @@ Public Class DetailedWindowTests
     End Sub
 
     <Fact>
+    Public Sub DetailedSettings78707_Writes_And_Reads_Registers_6_And_7()
+        Dim data As Long
+        Open_Window("78707", "TALDAVEX4636A")
+        Dim f = App.Forms.DetailedSettings78707
+        Write_Clear_Read(&H621139, f.cmd_reg_06_write, f.cmd_reg_06_read,
+                         f.reg06_3_to_0, "9", f.reg06_7_to_4, "3", f.reg06_9_to_8, 1, f.reg06_12, True,
+                         f.reg06_17, True, f.reg06_23_to_20, "6")
+        ' Each list holds every value of its field: all ones read into them, register 7 written back
+        For Each r In {5, 7, 9, 13}
+            WriteRegister(r, &HFFFFFF)
+        Next
+        f.cmd_read_all.PerformClick()
+        Assert.Equal({3, 31, 31, 7, 3, 7, 15, 3}, {f.reg05_1_to_0.SelectedIndex, f.reg07_4_to_0.SelectedIndex, f.reg07_9_to_5.SelectedIndex,
+                     f.reg07_16_to_14.SelectedIndex, f.reg07_18_to_17.SelectedIndex, f.reg09_2_to_0.SelectedIndex,
+                     f.reg09_13_to_10.SelectedIndex, f.reg13_12_to_11.SelectedIndex})
+        f.cmd_reg_07_write.PerformClick()
+        ReadRegister(7, data)
+        Assert.Equal(&H1FFFFFL, data)
+    End Sub
+
+    <Fact>
     Public Sub DetailedSettings704_Writes_And_Reads_Register_6()
         Open_Window("94075", "TALDAVEX704LP4E")
         Dim f = App.Forms.DetailedSettings704
