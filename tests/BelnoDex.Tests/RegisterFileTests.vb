@@ -17,6 +17,8 @@ Public Class RegisterFileTests
         Assert.True(Open_Board("97375"))
         RW_Regs_TALDAVEX_Mode_USB("")
         Get_CHIP_INFO_by_PROD_ID("TALDAVEX830LP6GE")
+        ' the first access makes the history window, whose start clears the history
+        ReadRegister(0, 0)
         History_INIT()
         WriteRegister(3, &H3C, "INTG")
         ReadRegister(3, 0)
