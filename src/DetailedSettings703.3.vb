@@ -276,7 +276,7 @@ errorhandle:
         ReadRegister(&H13, reg_19, "")
         ' Bits 15..0 are shown in decimal, in the same form as register 12.
         reg19_15_to_0.Text = Str(get_bit_slice(reg_19, 15, 0))
-        reg18_0.Checked = get_bit_slice(reg_19, 16, 16)
+        reg19_16.Checked = get_bit_slice(reg_19, 16, 16)
     End Sub
     Private Sub cmd_reg_20_read_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd_reg_20_read.Click
         Call reg_20_read_and_update_form()

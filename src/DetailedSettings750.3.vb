@@ -34,7 +34,7 @@ Partial Public Class DetailedSettings750
         On Error GoTo ON_ERROR_REG02_WRITE_Section
         Dim reg02_reg_val As Long
         ' The bounds 1 and 16383 match the 14-bit field, because 16383 = 2^14 - 1.
-        Call GetLong_from_MaskedTxtBox(new_value, 1I, reg02_13_to_0, 1, 16383, False)
+        Call GetLong_from_MaskedTxtBox(new_value, False, reg02_13_to_0, 1, 16383, False)
         reg02_reg_val = new_value
 
         '---------------------------

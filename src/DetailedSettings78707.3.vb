@@ -500,6 +500,7 @@ OnError:
     End Sub
     ' writes reg 12
     Private Sub cmd_reg_12_write_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd_reg_12_write.Click
+        write_to_VCO_RegisterC()
     End Sub
 
     'This pops up the Vco spi gui and sends the scommand to it

@@ -52,7 +52,7 @@ Public Class DetailedWindowsBTests
 
     <Fact>
     Public Sub Window_703_Writes_Register_3_And_Reads_It_Back()
-        Open_Window("97370", "TALDAVEX703LP4CE")
+        Open_Window("97370", "TALDAVEX703LP4CE", "19=13039")
         Dim w = BelnoDex.My.MyProject.Forms.DetailedSettings703
         w.reg03_15_to_0.Text = "100"
         w.cmd_reg_03_write.PerformClick()
@@ -60,6 +60,9 @@ Public Class DetailedWindowsBTests
         w.reg03_15_to_0.Text = ""
         w.cmd_read_all.PerformClick()
         Assert.Equal("100", w.reg03_15_to_0.Text.Trim())
+        ' Bit 16 of register 19 is 13H's Bist Busy; 12H's GPO State shows register 18 alone
+        Assert.True(w.reg19_16.Checked)
+        Assert.False(w.reg18_0.Checked)
         w.Close()
     End Sub
 

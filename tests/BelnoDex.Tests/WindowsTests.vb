@@ -180,6 +180,12 @@ Public Class DetailedWindowTests
         Write_Clear_Read(&HA886C5, f.cmd_reg_06_write, f.cmd_reg_06_read,
                          f.reg06_3_to_0, "5", f.reg06_7_to_4, "12", f.reg06_9_to_8, 2, f.reg06_10, True,
                          f.reg06_11, False, f.reg06_15, True, f.reg06_19, True, f.reg06_23_to_20, "10")
+        ' The ref divider ratio of register 02 is typed in decimal
+        Dim data As Long
+        f.reg02_13_to_0.Text = "20"
+        f.cmd_reg_02_write.PerformClick()
+        ReadRegister(2, data)
+        Assert.Equal(20L, data)
     End Sub
 
     <Fact>
@@ -201,6 +207,13 @@ Public Class DetailedWindowTests
         f.cmd_reg_07_write.PerformClick()
         ReadRegister(7, data)
         Assert.Equal(&H1FFFFFL, data)
+        ' 0Ch's Write packs its three fields at bits 0, 3 and 7
+        f.reg12_2_to_0.Text = "1"
+        f.reg12_6_to_3.Text = "2"
+        f.reg12_15_to_7.Text = "5"
+        f.cmd_reg_12_write.PerformClick()
+        ReadRegister(12, data)
+        Assert.Equal(657L, data)
     End Sub
 
     <Fact>
