@@ -45,10 +45,14 @@ Partial Public Class DetailedSettings703
         Dim reg_10 As Int64 = 0
 
         '*****Reg10******
+        On Error GoTo errorhandle
         reg_10 = ASCII_Hex_String.Convert_ASCII_To_Integer(reg10_23_to_0.Text)
         'remaining bits are zero
         '*****Write register****
         Generic_RW_Regs.WriteRegister(&HA, reg_10, "") 'Write reg 10
+        Exit Sub
+errorhandle:
+        Call OnErrorEvent()
     End Sub
     Private Sub reg_12_read_and_update_form()
         Dim reg_12 As Int64
@@ -63,11 +67,15 @@ Partial Public Class DetailedSettings703
     Private Sub cmd_reg_12_write_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd_reg_12_write.Click
         Dim reg_12 As Int64 = 0
         '******Reg12****Reference Clock Divider***
+        On Error GoTo errorhandle
         reg_12 = CInt(reg12_15_to_0.Text)
 
 
         'write register 
         Generic_RW_Regs.WriteRegister(&HC, reg_12, "")
+        Exit Sub
+errorhandle:
+        Call OnErrorEvent()
     End Sub
     Private Sub reg_15_read_and_update_form()
         Dim reg_15 As Int64
@@ -204,11 +212,14 @@ errorhandle:
         Dim reg_13 As Int64 = 0
 
         '*****Reg13******
+        On Error GoTo errorhandle
         reg_13 = ASCII_Hex_String.Convert_ASCII_To_Integer(reg13_23_to_0.Text)
         'remaining bits are zero
         '*****Write register****
         Generic_RW_Regs.WriteRegister(&HD, reg_13, "") 'Write reg 13
-
+        Exit Sub
+errorhandle:
+        Call OnErrorEvent()
     End Sub
 
     Private Sub DetailedSettings703_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
