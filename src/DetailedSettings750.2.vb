@@ -345,6 +345,8 @@ Error_Routine:
 	Private Sub cmd_reg_03_write_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd_reg_03_write.Click
 		Dim Reg_Val As Long
 
+		On Error GoTo Error_Routine
+
 		Reg_Val = 0
 
 		' Expects a 16-bit value, 0 to 65535. The leading space that Str adds on read is accepted
@@ -352,6 +354,11 @@ Error_Routine:
 		Reg_Val = CLng(reg03_15_to_0.Text)
 
         WriteRegister(3, Reg_Val, "")
+
+		Exit Sub
+Error_Routine:
+        OnErrorEvent()
+
     End Sub
 #End Region
 
