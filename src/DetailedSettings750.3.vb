@@ -225,9 +225,14 @@ ON_ERROR_REG07_WRITE_Section:
 
         Dim reg_10 As Long = 0
 
+        On Error GoTo ON_ERROR_REG10_WRITE_Section
         reg_10 = reg10_1_to_0.Text
 
         Call WriteRegister(10, reg_10, "")
+        Exit Sub
+ON_ERROR_REG10_WRITE_Section:
+        Call OnErrorEvent()
+        Exit Sub
 
     End Sub
 #End Region
@@ -237,7 +242,7 @@ ON_ERROR_REG07_WRITE_Section:
 
         Call ReadRegister(12, reg_12, "")
 
-        reg12_9_to_0.Text = Str(Get_Bit_Slice(reg_12, 12, 0))
+        reg12_9_to_0.Text = Str(Get_Bit_Slice(reg_12, 9, 0))
 
     End Sub
     Private Sub cmd_reg_12_read_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd_reg_12_read.Click
@@ -248,9 +253,13 @@ ON_ERROR_REG07_WRITE_Section:
     Private Sub cmd_reg_12_write_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd_reg_12_write.Click
         Dim reg_12 As Long = 0
 
+        On Error GoTo ON_ERROR_REG12_WRITE_Section
         reg_12 = CInt(reg12_9_to_0.Text)
 
         Call WriteRegister(12, reg_12, "")
+        Exit Sub
+ON_ERROR_REG12_WRITE_Section:
+        Call OnErrorEvent()
 
     End Sub
 
