@@ -191,21 +191,29 @@ OnError:
 #Region "Reg04 - RFoutDiv"
     'Button to change a bit by writing the word in reg 4
     Private Sub cmd_reg_04_write_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd_reg_04_write.Click
+        On Error GoTo OnError
         Dim data As Integer = 0
         data = Convert_ASCII_To_Integer(reg04_23_to_0.Text)
         WriteRegister(4, data)
+        Exit Sub
+OnError:
+        OnErrorEvent()
     End Sub
 #End Region
 
 #Region "Reg03 - N Divider"
     'Button to change a bit by writing the word in reg 3
     Private Sub cmd_reg_03_write_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd_reg_03_write.Click
+        On Error GoTo OnError
         Const reg_addr As Integer = 3
         Dim data As Integer
         ' CLng rounds a decimal entry to the nearest even whole number at .5, so 10.5 gives 10 and
         ' 11.5 gives 12.
         data = CLng(reg03_18_to_0.Text)
         WriteRegister(reg_addr, data)
+        Exit Sub
+OnError:
+        OnErrorEvent()
     End Sub
 #End Region
 
@@ -644,7 +652,7 @@ OnError:
 
     Private Sub DetailedSettings78707_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.GotFocus
         'form got focus
-        MsgBox("got focus")
+        System.Diagnostics.Debug.WriteLine("got focus")
     End Sub
 
     Private Sub DetailedSettings78702_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
