@@ -227,7 +227,7 @@ Err_Renamed: OnErrorEvent()
     End Sub
 
     Private Sub DetailedSettings87797_GotFocus(ByVal eventSender As Object, ByVal eventArgs As EventArgs) Handles Me.GotFocus
-        MsgBox("got focus")
+        System.Diagnostics.Debug.WriteLine("got focus")
     End Sub
 
     Private Sub DetailedSettings87797_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
