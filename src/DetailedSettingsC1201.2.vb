@@ -213,8 +213,8 @@ L0:
     Private Sub cmd_reg_05_write_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd_reg_05_write.Click
         Dim reg05_refdiv As Integer
 
-        ' Accepts 1 to 32767 (2^15 - 1); zero is rejected.
-        GetLong_from_TxtBox(reg05_refdiv, True, reg5_15_to_0, 1, 32767, False)
+        ' Accepts 1 to 65535 (2^16 - 1, bits 15..0 shown on read); zero is rejected.
+        GetLong_from_TxtBox(reg05_refdiv, True, reg5_15_to_0, 1, 65535, False)
 
         WriteRegister(5, reg05_refdiv, "")
     End Sub
