@@ -430,9 +430,9 @@ ErrHandler:
         Dim regVal As Integer = 0
 
         Dim tmp As Long = regVal
-        ' The bounds passed are 0 and &H3E (62). The field sits at bit 0, so the value needs no
+        ' The bounds passed are 0 and &H3F (63). The field sits at bit 0, so the value needs no
         ' shift.
-        GetLong_from_TxtBox(tmp, False, reg22_5_to_0, &H0, &H3E, False)
+        GetLong_from_TxtBox(tmp, False, reg22_5_to_0, &H0, &H3F, False)
         regVal = tmp
         regVal = regVal Or (reg22_7_to_6.SelectedIndex << 6)
         regVal = regVal Or (reg22_9_to_8.SelectedIndex << 8)
