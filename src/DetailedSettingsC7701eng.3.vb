@@ -684,8 +684,8 @@ enderror:
 
 
         Dim field_value As Long = reg22_content
-        ' The accepted range is 0 to 62, one short of the 63 that six bits could hold.
-        GetLong_from_TxtBox(field_value, False, reg22_5_to_0, 0, 62, False)
+        ' The accepted range is 0 to 63, the full span that six bits can hold.
+        GetLong_from_TxtBox(field_value, False, reg22_5_to_0, 0, 63, False)
 
         ' This field starts at bit 0, so it becomes the initial word without a shift. The later
         ' fields are ORed in above bit 5.
