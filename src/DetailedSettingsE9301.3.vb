@@ -499,8 +499,8 @@ CatchError:
         value = 0
 
         Dim lng As Long
-        ' The range 0..62 keeps the value inside bits 5..0, so it is ORed in without a shift.
-        GetLong_from_TxtBox(lng, False, reg22_5_to_0, 0, 62, False)
+        ' The range 0..63 keeps the value inside bits 5..0, so it is ORed in without a shift.
+        GetLong_from_TxtBox(lng, False, reg22_5_to_0, 0, 63, False)
         value = value Or lng
 
         ' The lists are shifted past the 6-bit text field at 6 and 8, and the flag goes to bit 10.
