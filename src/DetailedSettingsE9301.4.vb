@@ -245,9 +245,20 @@ Partial Public Class DetailedSettingsE9301
 
         ' Registers 13 and 14 have no summary box and fall through the Select without change.
         For i = 1 To 26 '26 is the last register
-            Call popluateTextBoxRegFormat(i)
+            If converttodecimal <> 0 Then
+                Call convertTextBoxRegToDecimal(i)
+            Else
+                Call popluateTextBoxRegFormat(i)
+            End If
         Next i
 
+    End Sub
+
+    Private Sub convertTextBoxRegToDecimal(ByVal regnumber As Integer)
+        Dim found() As Control = Me.Controls.Find(If(regnumber < 10, "TextBoxReg" & regnumber, "TextBoxReg" & Hex(regnumber).PadLeft(2, "0"c) & "h"), True)
+        If found.Length > 0 Then
+            found(0).Text = CStr(Convert.ToInt64(found(0).Text, 16))
+        End If
     End Sub
 
 #Region "Form Code used to move the form around without a windows ribbon"
