@@ -164,6 +164,8 @@ Module EFROM_functions
             End If
         End While
 
+        Instant_REG_Compiler = True
+
     End Function
 
     Public Function Instant_Disassembly(ByVal EFR_Code As String, ByRef Source_Out As String) As Boolean
@@ -190,7 +192,7 @@ Module EFROM_functions
                 End Try
                 ' Every atom must be a nibble value. One bad atom aborts the whole load with a
                 ' message and returns False, and the lines already decoded stay in Source_Out.
-                If (Not rd_Raw_Line_Ok) Or rd_UCD01_val8 > 16 Then
+                If (Not rd_Raw_Line_Ok) Or rd_UCD01_val8 > 15 Then
                     MsgBox("Wrong data in line: " & CStr(rd_Line_Num) & " Abort Loading File.")
                     Exit Function
                 End If
@@ -243,6 +245,7 @@ Module EFROM_functions
         Dim rd_Opc As Byte
         Dim rd_WR_operand_bytes As Byte
         Dim rd_WR_Data As Long
+        Dim rd_All_Ok As Boolean = True
 
         Dim Reg_Addr As Integer = 0
         Dim PC As Integer = 0
@@ -258,8 +261,8 @@ Module EFROM_functions
 
         While Get_Line(EFR_Source, rd_Line)
             rd_Raw_Line = rd_Line
-            ' Both flags are reset for each line, so the returned value depends only on the
-            ' last line read.
+            ' Both flags are reset for each line, and any line in error makes the returned
+            ' value False.
             rd_Operand_ok = True
             rd_Raw_Line_Ok = True
             If Get_Atom(rd_Line, rd_Atom) Then
@@ -428,6 +431,7 @@ Module EFROM_functions
 
                     If Not (rd_Operand_ok And rd_Raw_Line_Ok) Then
                         rd_Line_Comment += " // ERROR "
+                        rd_All_Ok = False
 
                     ElseIf rd_Mnemonic = "AJMP" Then
                         rd_Line_Comment += " // Jump to Reg " & CStr(Reg_Addr)
@@ -452,7 +456,7 @@ Module EFROM_functions
             End If
         End While
 
-        Return rd_Operand_ok And rd_Raw_Line_Ok
+        Return rd_All_Ok
 
     End Function
 
