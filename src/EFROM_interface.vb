@@ -285,10 +285,10 @@ cmd_reg_2930_write_error:
                 'Run text box at set FG assembler.  Instant Machine Code View
                 Instant_Assembly(edit_rom_box.Text, translate_rom_box.Text, mcode_box.Text)
             ' prog_mode also lists a third entry, index 2. Once it is selected, the next edit
-            ' lands here and End stops the whole program.
+            ' lands here and is not translated.
             Case Else
                 MsgBox("ERROR: ILLEGAL TRANSLATION MODE")
-                End
+                Exit Sub
         End Select
 
     End Sub
@@ -322,8 +322,6 @@ cmd_reg_2930_write_error:
                 i = i + 1
             End While
         End While
-        'adjust for the fact that the loop increments at the end
-        i = i - 1
 
 
         For j = 1 To Len(o_stream)
