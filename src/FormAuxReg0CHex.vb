@@ -44,6 +44,5 @@ Public Class FormAuxReg0CHex
         Else
             TextBox_reg12.Text = Str(Get_Bit_Slice(BFValue_12, 13, 0))
         End If
-        TextBox_reg12.Text = BFValue_12
     End Sub
 End Class
