@@ -765,7 +765,10 @@ Public Class Form_Ramp_Main
         ' The sweep is always stopped before new registers are calculated and sent.
         Stop_Ramp()
 
-        Calculate_RAMP_Regs(idiv_Reg, fdiv_Reg, StepSize_Reg, NrOfSteps_Reg, DwellTime_Reg, DirectionDown)
+        If Not Calculate_RAMP_Regs(idiv_Reg, fdiv_Reg, StepSize_Reg, NrOfSteps_Reg, DwellTime_Reg, DirectionDown) Then
+            Label_RampStart_Status.Text = "INVALID RAMP PARAMETERS"
+            Return
+        End If
 
         ' obtain checkbox values
         SingleDirection = CheckBox_SingleDirection.Checked
