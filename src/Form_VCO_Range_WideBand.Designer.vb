@@ -127,7 +127,7 @@ Partial Class Form_VCO_Range_WideBand
     '
     'TextBox_Range_low
     '
-    Me.TextBox_Range_low.ForeColor = System.Drawing.SystemColors.Control
+    Me.TextBox_Range_low.ForeColor = System.Drawing.SystemColors.WindowText
     Me.TextBox_Range_low.Location = New System.Drawing.Point(280, 177)
     Me.TextBox_Range_low.Margin = New System.Windows.Forms.Padding(4, 4, 4, 4)
     Me.TextBox_Range_low.Name = "TextBox_Range_low"
