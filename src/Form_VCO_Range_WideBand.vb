@@ -188,6 +188,7 @@ Public Class Form_VCO_Range_WideBand
 
       Case Else
         MsgBox("No VCO Scan defined for this device")
+        Exit Sub
 
     End Select
 
@@ -215,9 +216,9 @@ Public Class Form_VCO_Range_WideBand
         Application.DoEvents()
       Loop Until ((LockStatus = True) Or (VCO_Range_Cancel = True))
 
-      ' The lower edge is refined only when the start lies below one step. Otherwise the first
-      ' coarse lock is taken as the lower limit.
-      If STARTF_val < freq_step Then
+      ' The lower edge is refined only when the start lies below one step and did not lock itself.
+      ' Otherwise the first coarse lock is taken as the lower limit.
+      If STARTF_val < freq_step And low_start_freq <> STARTF_val Then
         high_start_freq = STARTF_val
         low_end_freq = low_start_freq
         ' Bisects between the unlocked start and the locked point, moving down while midpoints
@@ -443,6 +444,7 @@ Public Class Form_VCO_Range_WideBand
         ' The divider is capped at 62 before it is written to the chip.
         If div_actual > 62 Then
           div_actual = 62
+          Frm_BelnoDex_Interface.txt_vco_to_out_divider.Text = div_actual
         End If
       End If
       ' Shows the VCO frequency the chosen divider implies, div_actual times the requested output.
