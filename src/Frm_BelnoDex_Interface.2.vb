@@ -42,16 +42,16 @@ Partial Public Class Frm_BelnoDex_Interface
 			End Select
 
 
-			' In override mode the dividers come from what the user typed. CDbl raises an error if
-			' either box does not hold a number.
+			' In override mode the dividers come from what the user typed. A box that does not
+			' hold a number gives a divider of 0.
 			If radio_divmode_override.Checked = True Then
 
 				radio_divmode_auto.Checked = False
 				txt_vco_to_ps_divider.Enabled = True
 				txt_vco_to_out_divider.Enabled = True
 
-				vco_to_out_divider = CDbl(txt_vco_to_out_divider.Text)
-				vco_to_ps_divider = CDbl(txt_vco_to_ps_divider.Text)
+				Double.TryParse(txt_vco_to_out_divider.Text, vco_to_out_divider)
+				Double.TryParse(txt_vco_to_ps_divider.Text, vco_to_ps_divider)
 			Else
 				' In auto mode the dividers are computed and written back, so the disabled boxes
 				' show the values in use.
@@ -199,7 +199,6 @@ Partial Public Class Frm_BelnoDex_Interface
 		If Disable_Hist_When_Switch_Windows = True Then
 			DISABLE_RW_REGS_HISTORY = True
 		End If
-		DISABLE_RW_REGS_HISTORY = store_last
 
 		' The form is refreshed from the registers only while EXACT_FREQ_INITIATED is False.
 		If EXACT_FREQ_INITIATED = False Then
@@ -210,6 +209,8 @@ Partial Public Class Frm_BelnoDex_Interface
 		Call update_ComboBox_Mixer_Power()
 		Call get_rf_divider_ratio_from_reg_and_populate_TextBox_rf_output_divider()
 		Call get_rf_prescaler_ratio_from_reg_and_populate_TextBox_vco_prescaler_e9301()
+
+		DISABLE_RW_REGS_HISTORY = store_last
 
 	End Sub
 
@@ -254,7 +255,7 @@ Partial Public Class Frm_BelnoDex_Interface
 
 		Call GET_USER_CHIP_INFO(CURRENT_CHIP_INFO.PROD_ID, Main_ChipInfo_TextBox.Text)
 
-		If CURRENT_CHIP_INFO.PROD_ID Is "TALDAVEX832ALP6GE" Then
+		If CURRENT_CHIP_INFO.PROD_ID = "TALDAVEX832ALP6GE" Then
 			' TALDAVEX832ALP6GE uses the open USB mode. Every other part uses the TALDAVEX mode.
 			RW_Regs_USB_V1p2.RW_Regs_Open_Mode_USB("")
 		Else
