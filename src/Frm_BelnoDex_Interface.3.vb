@@ -166,8 +166,8 @@ Partial Public Class Frm_BelnoDex_Interface
             ad4 = Get_Bit(io_reg, 1)
             ad7 = Get_Bit(io_reg, 2)
 
-            ' Both bits clear means both boxes checked and both set means both unchecked. Only
-            ' mixed states copy the bits directly (nonzero becomes True).
+            ' Both bits clear means both boxes checked and both set means both unchecked. Mixed
+            ' states follow the same rule per bit (a clear bit checks its box).
             If (ad4 = 0 And ad7 = 0) Then                   ' Lo Sel : Int   : Lo Sel Ext : LO_2_EN : LO_2
                 CheckBox_LO_SEL.Checked = True             '    LO       : VCO_OUT2: LO_SEL    : 1       : VCO_OUT1(Int)
                 CheckBox_LO_2_EN.Checked = True            '    0        : VCO_OUT2: RF2       : 0       : 0
@@ -177,8 +177,8 @@ Partial Public Class Frm_BelnoDex_Interface
                 CheckBox_LO_2_EN.Checked = False
                 Exit Sub
             Else
-                CheckBox_LO_SEL.Checked = ad4
-                CheckBox_LO_2_EN.Checked = ad7
+                CheckBox_LO_SEL.Checked = (ad4 = 0)
+                CheckBox_LO_2_EN.Checked = (ad7 = 0)
             End If
         End If
 
