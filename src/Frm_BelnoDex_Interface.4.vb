@@ -131,6 +131,7 @@ Partial Public Class Frm_BelnoDex_Interface
                 ' use the capped value.
                 If DIVIDER_2 > 62 Then
                     DIVIDER_2 = 62
+                    txt_vco_to_out_divider.Text = "62"
                     Call Mod_ServiceRoutines.set_vco_to_out_divider(DIVIDER_2)
                 End If
             End If
