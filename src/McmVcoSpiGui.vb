@@ -494,8 +494,8 @@ L0:
         ' Example: chip id 5, register 1, data 496 gives 5 + 8 + 63488 = 63501 (&HF80D). Addition
         ' acts as OR only while the fields stay within chip id 0-7, register 0-15 and data 0-511.
         spiword = spiword + (Me.combo_chipid.SelectedIndex << 0)
-        spiword = spiword + (Me.combo_regaddr.SelectedIndex << 3)
-        spiword = spiword + (Me.txtdec.Text << 7)
+        spiword = spiword + (Max(0, Me.combo_regaddr.SelectedIndex) << 3)
+        spiword = spiword + (CLng(Val(Me.txtdec.Text)) << 7)
 
         ' txtSynthReg gives the synthesizer register the word goes through; it is disabled, so it
         ' cannot be edited here.
