@@ -76,6 +76,7 @@ Module Mod_Global_Declaration
     Sub MouseDown(ByRef left As Integer, ByRef Top As Integer)
         mousex = System.Windows.Forms.Cursor.Position.X - left
         mousey = System.Windows.Forms.Cursor.Position.Y - Top
+        drag = True
     End Sub
 
     ''' <summary>
