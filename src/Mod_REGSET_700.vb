@@ -54,8 +54,8 @@ Module Mod_REGSET_700
             noerrors = ReadRegister(9, readback, "set_leak Read ")
         End If
 
-        Dim writeup As Byte
-        Dim writedn As Byte
+        Dim writeup As Integer
+        Dim writedn As Integer
 
         ' The sign picks the direction. The magnitude 0-7 goes into the up field (bits 2-4) or the
         ' down field (bits 7-9), and the other field is zeroed so only one direction is ever set.
@@ -254,7 +254,7 @@ Module Mod_REGSET_700
 
         Dim noerrors As Boolean = True
 
-        If (Nint > 16777216 Or Nint < 32) Then
+        If (Nint > 16777215 Or Nint < 32) Then
             MsgBox("set_Nint : Requested integer divider setting of " & Nint & " is outside the available settings for this synthesiser.")
             noerrors = False
         End If
@@ -324,6 +324,7 @@ Module Mod_REGSET_700
         bits = 16777216 * frac
         If (bits >= 16777216) Then
             MsgBox("Problem in coverting frac to fixpt in set_Nfrac")
+            noerrors = False
         End If
         If (noerrors) Then
             noerrors = WriteRegister(4, bits, "REGSET_700 set_Nfrac Write ")
@@ -692,8 +693,8 @@ Module Mod_REGSET_700
         ' Up trim is bits 0-3 of register 8, range 0-15.
         set_uptrim = setlng(8, 4, 0, 15, setting)
 
-        'TEMP DEBUG VERSION TO CHECK DIVFREQ
-        Return False
+        'Result of the register write
+        Return set_uptrim
     End Function
 
     Public Function set_dntrim(setting As Integer) As Boolean
@@ -701,8 +702,8 @@ Module Mod_REGSET_700
         ' Down trim is bits 4-7 of register 8, range 0-15.
         set_dntrim = setlng(8, 4, 4, 15, setting)
 
-        'TEMP DEBUG VERSION TO CHECK DIVFREQ
-        Return False
+        'Result of the register write
+        Return set_dntrim
     End Function
 
     Public Function set_pfd_dnforce(en_disb As Boolean) As Boolean
@@ -714,8 +715,8 @@ Module Mod_REGSET_700
 
         set_pfd_dnforce = writeback1 And writeback2
 
-        'TEMP DEBUG VERSION TO CHECK DIVFREQ
-        Return False
+        'Result of both register writes
+        Return set_pfd_dnforce
     End Function
 
     Public Function set_pfd_upforce(en_disb As Boolean) As Boolean
@@ -725,8 +726,8 @@ Module Mod_REGSET_700
 
         set_pfd_upforce = writeback1 And writeback2
 
-        'TEMP DEBUG VERSION TO CHECK DIVFREQ
-        Return False
+        'Result of both register writes
+        Return set_pfd_upforce
     End Function
 
     Public Function set_lockdet_en(Optional setting As Boolean = True) As Boolean
@@ -770,30 +771,27 @@ Module Mod_REGSET_700
     End Function
 
     Public Function set_frac_register(frac As Long) As Boolean
-        ' Raw 24-bit write to register 4. The value is written even when the message is shown, and
-        ' True is returned whatever the write reports.
+        ' Raw 24-bit write to register 4. A value wider than 24 bits is not written, and the
+        ' result of the write is returned.
         If (frac > 16777215) Then
             MsgBox("wrong frac register value")
+            Return False
         End If
-        WriteRegister(4, frac, "REGSET_700 set_frac_register")
-        Return True
+        Return WriteRegister(4, frac, "REGSET_700 set_frac_register")
     End Function
 
     Public Function get_frac_register(ByRef frac As Long) As Boolean
-        ' Raw, unmasked read of register 4. This always returns True.
-        ReadRegister(4, frac, "REGSET_700 get_frac_register")
-        Return True
+        ' Raw, unmasked read of register 4. This returns the result of the read.
+        Return ReadRegister(4, frac, "REGSET_700 get_frac_register")
     End Function
 
     Public Function set_intg_register(intg As Long) As Boolean
-        ' Raw write to register 3; this always returns True.
-        WriteRegister(3, intg, "REGSET_700 set_intg_register")
-        Return True
+        ' Raw write to register 3; this returns the result of the write.
+        Return WriteRegister(3, intg, "REGSET_700 set_intg_register")
     End Function
 
     Public Function get_intg_register(ByRef intg As Long) As Boolean
-        ReadRegister(3, intg, "REGSET_700 get_intg_register")
-        Return True
+        Return ReadRegister(3, intg, "REGSET_700 get_intg_register")
     End Function
 
     Public Function get_frac_regaddr(ByRef addr As Long) As Boolean
