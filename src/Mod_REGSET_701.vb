@@ -24,17 +24,17 @@ Public Module Mod_REGSET_701
         ' A rejected value skips both the read and the write, so the register is left untouched.
         If ret_val Then ret_val = ReadRegister(8, rdbk_val, "set_leak Read ")
 
-        Dim chrg_pump_mode As Byte
-        Dim leak_bits As Byte
+        Dim chrg_pump_mode As Integer
+        Dim leak_bits As Integer
         ' Positive leakage goes to bits 8 to 11 and negative leakage to bits 12 to 15, and the
         ' other nibble is always zeroed. Example: -5 writes 0 to bits 8 to 11 and 5 to bits 12 to
         ' 15.
         If leakage >= 0 Then
-            chrg_pump_mode = CByte(absleak)
+            chrg_pump_mode = absleak
             leak_bits = 0
         Else
             chrg_pump_mode = 0
-            leak_bits = CByte(absleak)
+            leak_bits = absleak
         End If
         ' Both nibbles are computed even after a failed read, but the write below runs only when
         ' the read succeeded.
@@ -192,8 +192,8 @@ Public Module Mod_REGSET_701
     Public Function set_Nint(ByVal Nint As Long) As Boolean
         Dim ret_val As Boolean = True
 
-        ' Accepts 32 to 2^24 inclusive. The value is written whole, without read-modify-write.
-        If Nint > (2 ^ 24) Or Nint < 32 Then
+        ' Accepts 32 to 2^24 - 1 inclusive. The value is written whole, without read-modify-write.
+        If Nint >= (2 ^ 24) Or Nint < 32 Then
             MsgBox("set_Nint : Requested integer divider setting of " & Nint & " is outside the available settings for this synthesiser.")
             ret_val = False
         End If
@@ -249,7 +249,10 @@ Public Module Mod_REGSET_701
         ' a fraction just below 1 can round up to 2^24, which the next line reports.
         Dim proper_fix As Long = CType((2 ^ 24) * frac, Long)
 
-        If proper_fix >= (2 ^ 24) Then MsgBox("Problem in coverting frac to fixpt in set_Nfrac")
+        If proper_fix >= (2 ^ 24) Then
+            MsgBox("Problem in coverting frac to fixpt in set_Nfrac")
+            ret_val = False
+        End If
 
         If ret_val Then ret_val = WriteRegister(16, proper_fix, "set_Nfrac Write ")
 
@@ -330,7 +333,7 @@ Public Module Mod_REGSET_701
     End Function
 
     Public Function get_Rint(ByRef setting As Long) As Boolean
-        get_Rint = CBool(getlng(3, 13, 0, setting))
+        get_Rint = CBool(getlng(3, 14, 0, setting))
     End Function
     '==========================================================================================================================
     ' Get Algorithmic Lock Detect Status
@@ -552,16 +555,19 @@ Public Module Mod_REGSET_701
     End Function
 
     Public Function set_frac_register(ByVal frac As Long) As Boolean
-        ' The result is always True, whatever the write returns, so Ramp_Update's chain continues
-        ' past this step.
-        If frac > &HFFFFFF Then MsgBox("wrong frac register value")
-        WriteRegister(16, frac, "REGSET_701 set_frac_register")
-        set_frac_register = True
+        ' The result is False for an out-of-range value or a failed write, so Ramp_Update's chain
+        ' stops at this step.
+        Dim ret_val As Boolean = True
+        If frac > &HFFFFFF Then
+            MsgBox("wrong frac register value")
+            ret_val = False
+        End If
+        If ret_val Then ret_val = WriteRegister(16, frac, "REGSET_701 set_frac_register")
+        set_frac_register = ret_val
     End Function
 
     Public Function get_frac_register(ByRef frac As Long) As Boolean
-        ReadRegister(16, frac, "REGSET_701 get_frac_register")
-        get_frac_register = True
+        get_frac_register = ReadRegister(16, frac, "REGSET_701 get_frac_register")
     End Function
 
     Public Function set_intg_register(ByVal intg As Long) As Boolean
