@@ -64,7 +64,7 @@ Module Mod_REGSET_703
                 If Abs(leakage_shadow) > 127 Then
                     ' The field holds at most 127. ii is recomputed as the cycle count that 127
                     ' corresponds to, so the message shows what is actually achievable.
-                    ii = (n + nfrac) * 127 / (4 * Iset)
+                    ii = Sign(leakage_shadow) * (n + nfrac) * 127 / (4 * Iset)
                     MsgBox("Cannot achieve a high enough leakage offset with this current setting. Setting leakage to max of 127, or " & ii & " cycles.")
                     If ii > 0 Then
                         leakage_shadow = 127
@@ -90,7 +90,7 @@ Module Mod_REGSET_703
 
         ' Register 9 bits 14..20 hold the leakage magnitude. Bits 21..22 hold its direction: 0
         ' off, 1 up, 2 down.
-        leakage_bitwritestring = readmodwr_bitstr(regrd, 14, 7, CByte(leakage_bitread))
+        leakage_bitwritestring = readmodwr_bitstr(regrd, 14, 7, leakage_bitread)
         If leakage_shadow = 0 Then
             leakage_bitwritestring = readmodwr_bitstr(leakage_bitwritestring, 21, 2, 0) 'Set the "_off" bit
         ElseIf leakage_shadow > 0 Then
@@ -239,9 +239,9 @@ Module Mod_REGSET_703
         Dim localstatus As Boolean = True
         Dim readback As Long
 
-        ' Accepts 16 through 2^24. The whole of register 3 is written rather than a
+        ' Accepts 16 through 2^24 - 1. The whole of register 3 is written rather than a
         ' read-modify-write, so any other bits in it are cleared.
-        If Nint > 2 ^ 24 Or Nint < 16 Then
+        If Nint >= 2 ^ 24 Or Nint < 16 Then
             MsgBox("set_Nint : Requested integer divider setting of " & Nint & " is outside the available settings for this synthesiser.")
             localstatus = False
         End If
@@ -296,6 +296,7 @@ Module Mod_REGSET_703
         fraccalc = CLng(2 ^ 24 * frac)
         If fraccalc >= &H1000000 Then
             MsgBox("Problem in coverting frac to fixpt in set_Nfrac")
+            localstatus = False
         End If
 
         If localstatus Then localstatus = Generic_RW_Regs.WriteRegister(4, fraccalc, "set_Nfrac Write ")
@@ -409,6 +410,7 @@ Module Mod_REGSET_703
         Dim Nint, Rint, vco_df, chipID As Long
         get_chipID(chipID)
         get_dsm_on(dsmon) 'Fracmode
+        get_dsm_byp(dsmbyp)
         get_Nint(Nint)
         get_Nfrac(nfrac)
         get_Rint(Rint)
@@ -597,6 +599,7 @@ Module Mod_REGSET_703
     Public Function set_frac_register(ByVal frac As Long) As Boolean
         If frac > &HFFFFFFL Then
             MsgBox("wrong frac register value")
+            Return False
         End If
 
         'bug in HW that can induce large disturbance if change Nfrac when output divider is acting
@@ -606,35 +609,28 @@ Module Mod_REGSET_703
 
 
         ' The raw 24-bit register value is written without the fixed-point conversion of
-        ' set_Nfrac. The function returns True whatever the write result.
-        WriteRegister(4, frac, MODULE_NAME & " set_frac_register")
+        ' set_Nfrac. The function returns the write result.
+        set_frac_register = WriteRegister(4, frac, MODULE_NAME & " set_frac_register")
         If leak_auto Then
             set_leak(0)
         End If
-        set_frac_register = True
 
     End Function
 
     Public Function get_frac_register(ByRef frac As Long) As Boolean
 
-        ReadRegister(4, frac, MODULE_NAME & " get_frac_register")
-
-        get_frac_register = True
+        get_frac_register = ReadRegister(4, frac, MODULE_NAME & " get_frac_register")
 
     End Function
 
     Public Function set_intg_register(ByVal intg As Long) As Boolean
 
-        WriteRegister(3, intg, MODULE_NAME & " set_intg_register")
-
-        set_intg_register = True
+        set_intg_register = WriteRegister(3, intg, MODULE_NAME & " set_intg_register")
 
     End Function
 
     Public Function get_intg_register(ByRef intg As Long) As Boolean
-        ReadRegister(3, intg, MODULE_NAME & " get_intg_register")
-
-        get_intg_register = True
+        get_intg_register = ReadRegister(3, intg, MODULE_NAME & " get_intg_register")
 
     End Function
 
@@ -738,8 +734,8 @@ Module Mod_REGSET_703
     Public Function get_exact_freq_mode(ByRef channels_per_bnd As Long) As Boolean
         Dim mode As Long
         'Get whether chip is using value written or from prev spifi
-        get_exact_freq_mode = getbit(13, 14, 0, channels_per_bnd)
-        getbit(6, 3, 5, mode)
+        get_exact_freq_mode = getlng(13, 14, 0, channels_per_bnd)
+        getlng(6, 3, 5, mode)
         ' The channel count is reported as 0 unless the register 6 mode field reads 2.
         If mode <> 2 Then
             channels_per_bnd = 0
