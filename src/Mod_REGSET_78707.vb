@@ -25,8 +25,8 @@ Public Module Mod_REGSET_78707
             flg_success = ReadRegister(9, setting, "set_leak Read ")
         End If
 
-        Dim upvalue As Byte
-        Dim dnvalue As Byte
+        Dim upvalue As Integer
+        Dim dnvalue As Integer
         If (leakage >= 0) Then
             upvalue = abs
             dnvalue = 0
@@ -229,14 +229,14 @@ Public Module Mod_REGSET_78707
 
         Dim flg_success As Boolean = True
 
-        If Nint > (2 ^ 24) Or Nint < 32 Then
+        If Nint >= (2 ^ 24) Or Nint < 32 Then
             MsgBox("set_Nint : " & "Requested integer divider setting of " & Nint & " is outside the available settings for this synthesiser.")
             flg_success = False
         End If
 
         If flg_success Then
             ' Writes the whole of register 3 without reading it first, so any other bits in it are
-            ' replaced. The accepted range is 32 to 2^24 inclusive.
+            ' replaced. The accepted range is 32 to 2^24 - 1.
             flg_success = WriteRegister(3, Nint, "set_Nint Write ")
         End If
 
@@ -307,6 +307,7 @@ Public Module Mod_REGSET_78707
         fraclong = CLng((2 ^ 24) * frac)
         If fraclong >= 2 ^ 24 Then
             MsgBox("Problem in coverting frac to fixpt in set_Nfrac")
+            flg_success = False
         End If
 
         If flg_success Then
@@ -366,10 +367,10 @@ Public Module Mod_REGSET_78707
 
     Public Function set_dsm_on(ByVal on_offb As Boolean) As Boolean
 
-        ' Bits 10 and 11 of register 6 are both set to the same value. The returned result is from
-        ' the bit 11 write only, and get_dsm_on reads bit 10 alone.
+        ' Bits 10 and 11 of register 6 are both set to the same value. The returned result is True
+        ' only if both writes succeed, and get_dsm_on reads bit 10 alone.
         set_dsm_on = setbit(6, 1, 10, on_offb)
-        set_dsm_on = setbit(6, 1, 11, on_offb)
+        set_dsm_on = CBool(setbit(6, 1, 11, on_offb)) And set_dsm_on
 
     End Function
     Public Function get_dsm_on(ByRef setting As Boolean) As Boolean
@@ -709,7 +710,7 @@ Public Module Mod_REGSET_78707
         If (frac > ((2 ^ 24) - 1)) Then
 
             MsgBox("wrong frac register value")
-
+            Return False
         End If
 
         ' Before register 4 is written, this writes cap setting 0, closed loop, to VCO register 0
@@ -717,19 +718,18 @@ Public Module Mod_REGSET_78707
         vco_setcap(0, False, 0)
 
 
-        ' This write also happens when frac was reported out of range. The function returns True
-        ' whatever WriteRegister returns.
-        WriteRegister(4, frac, MODULE_NAME & " set_frac_register")
+        ' The function returns whatever WriteRegister returns.
+        Dim flg_success As Boolean = WriteRegister(4, frac, MODULE_NAME & " set_frac_register")
 
-        set_frac_register = True
+        set_frac_register = flg_success
 
     End Function
 
     Public Function get_frac_register(ByRef frac As Long) As Boolean
 
-        ReadRegister(4, frac, MODULE_NAME & " get_frac_register")
+        Dim flg_success As Boolean = ReadRegister(4, frac, MODULE_NAME & " get_frac_register")
 
-        get_frac_register = True
+        get_frac_register = flg_success
 
     End Function
 
@@ -737,17 +737,15 @@ Public Module Mod_REGSET_78707
 
         'choose number - 24bits
 
-        WriteRegister(3, intg, MODULE_NAME & " set_intg_register")
+        Dim flg_success As Boolean = WriteRegister(3, intg, MODULE_NAME & " set_intg_register")
 
-        set_intg_register = True
+        set_intg_register = flg_success
 
     End Function
 
     Public Function get_intg_register(ByRef intg As Long) As Boolean
 
-        ReadRegister(3, intg, MODULE_NAME & " get_intg_register")
-
-        get_intg_register = True
+        get_intg_register = ReadRegister(3, intg, MODULE_NAME & " get_intg_register")
 
     End Function
 
