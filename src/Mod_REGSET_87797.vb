@@ -59,7 +59,7 @@ Public Module Mod_REGSET_87797
                     leak_auto_cycles = (Nint + Nfrac) * 127 / (4 * upIstr) 'get a consistent value for info
                     MsgBox("Cannot achieve a high enough leakage offset with this current setting. " _
                     & "Setting leakage to max of 127, or " & leak_auto_cycles & " cycles.")
-                    If leak_auto_cycles > 0 Then
+                    If leakt > 0 Then
                         leakt = 127
                     Else
                         leakt = -127
@@ -87,7 +87,7 @@ Public Module Mod_REGSET_87797
         ' Register 9 also holds the down current in bits 0-6 and the up current in bits 7-13. The
         ' magnitude goes in bits 14-20 and the direction in bits 21-22 (0 off, 1 positive, 2
         ' negative), so the register must be read and modified rather than overwritten.
-        regwrd2 = readmodwr_bitstr(regwrd, 14, 7, CByte(tempabs))
+        regwrd2 = readmodwr_bitstr(regwrd, 14, 7, tempabs)
 
         If leakt = 0 Then
             regwrd2 = readmodwr_bitstr(regwrd2, 21, 2, 0)
@@ -221,9 +221,9 @@ Public Module Mod_REGSET_87797
 
     Public Function set_Nint(ByVal Nint As Long) As Boolean
         Dim err_happened = True
-        ' Valid integer dividers are 16 to 2^24 inclusive. The value fills register 3 with no
+        ' Valid integer dividers are 16 to 2^24 - 1 inclusive. The value fills register 3 with no
         ' read-modify-write.
-        If Nint > 2 ^ 24 Or Nint < 16 Then
+        If Nint >= 2 ^ 24 Or Nint < 16 Then
             MsgBox("set_Nint : Requested integer divider setting of " & Nint & " is outside the available settings for this synthesiser.")
             err_happened = False
         End If
@@ -267,10 +267,11 @@ Public Module Mod_REGSET_87797
         End If
         ' Assigning a Double to a Long rounds to nearest. For example, 0.25 becomes &H400000. A
         ' fraction within half a step of 1 rounds to 2^24, which is what the check below catches,
-        ' though it only shows a message.
+        ' and the write is then skipped.
         Dim fracwrd As Long = 2 ^ 24 * frac
         If fracwrd >= 2 ^ 24 Then
             MsgBox("Problem in coverting frac to fixpt in set_Nfrac")
+            err_happened = False
         End If
         If err_happened Then    'only do the write if we have to...
             err_happened = WriteRegister(4, fracwrd, "set_Nfrac Write ")
@@ -319,7 +320,7 @@ Public Module Mod_REGSET_87797
         set_dsm_on = setbit(6, 1, 11, on_offb)
         ' Integer mode has no auto leakage offset. With dsm off, set_leak computes 0 whatever
         ' value it is given.
-        If on_offb = False And leak_auto = True Then 'if auto leakage is enabled, set to 0 in this mode
+        If leak_auto = True Then 'if auto leakage is enabled, recompute it for this mode
             set_leak(0)
         End If
 
@@ -568,11 +569,12 @@ Public Module Mod_REGSET_87797
         'does assume fixed point register value
         If frac > &HFFFFFF Then
             MsgBox("wrong frac register value")
+            Return False
         End If
         ' Every fraction write is preceded by writing VCO sub-register 0 with cap 0 and open loop
         ' off.
         Call vco_setcap(0, False)
-        WriteRegister(4, frac, "REGSET_87797 set_frac_register")
+        If Not WriteRegister(4, frac, "REGSET_87797 set_frac_register") Then Return False
         If leak_auto Then
             set_leak(0)
         End If
@@ -582,19 +584,16 @@ Public Module Mod_REGSET_87797
 
     Public Function get_frac_register(ByRef frac As Long) As Boolean
         'does assume register value
-        ReadRegister(4, frac, "REGSET_87797 get_frac_register")
-        get_frac_register = True
+        get_frac_register = ReadRegister(4, frac, "REGSET_87797 get_frac_register")
     End Function
     Public Function set_intg_register(ByVal intg As Long) As Boolean
         'does assume register value
-        WriteRegister(3, intg, "REGSET_87797 set_intg_register")
-        set_intg_register = True
+        set_intg_register = WriteRegister(3, intg, "REGSET_87797 set_intg_register")
     End Function
 
     Public Function get_intg_register(ByRef intg As Long) As Boolean
         'does assume register value
-        ReadRegister(3, intg, "REGSET_87797 get_intg_register")
-        get_intg_register = True
+        get_intg_register = ReadRegister(3, intg, "REGSET_87797 get_intg_register")
     End Function
 
 
@@ -635,6 +634,8 @@ Public Module Mod_REGSET_87797
         Dim wrd As Long, chipa As Long
         If chipaddr = 99 Then
             Call get_vco_chipaddr(chipa)
+        Else
+            chipa = chipaddr
         End If
         If openloop Then
             ' Sub-register 0: bit 0 of the data selects open loop, and the cap setting sits above
@@ -676,6 +677,8 @@ Public Module Mod_REGSET_87797
         Dim pow_boost As String
         If chipaddr = 99 Then
             Call get_vco_chipaddr(chipa)
+        Else
+            chipa = chipaddr
         End If
         ' SelectedIndex is stored as a String, and the comparisons below convert it back to a
         ' number.
