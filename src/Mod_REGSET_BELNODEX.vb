@@ -80,7 +80,7 @@ Module Mod_REGSET_BELNODEX
             Case REGSET_E9301 : set_leak_auto = CBool(Mod_REGSET_E9301.set_leak_auto(on_offb, VCOcycles))
         End Select
 
-        Return True
+        Return set_leak_auto
 
     End Function
 
@@ -619,6 +619,7 @@ Module Mod_REGSET_BELNODEX
             Case REGSET_87797 : Generic_Ramp_Update = False
             Case REGSET_C1201 : Generic_Ramp_Update = False
             Case REGSET_E9301 : Generic_Ramp_Update = False
+            Case REGSET_703 : Generic_Ramp_Update = False
             ' The _Reg arguments are register values passed unchanged to the chip module. This
             ' layer does no range check or conversion on them.
             Case REGSET_701 : Generic_Ramp_Update = Mod_REGSET_701.Ramp_Update(idiv_Reg, fdiv_Reg, StepSize_Reg, NrOfSteps_Reg, DwellTime_Reg, DirectionDown, SingleDirection, SingleStep, ExtTrigger)
