@@ -96,7 +96,7 @@ Module Mod_REGSET_C1201
                     leak_cycles = (Ni + Nf) * 127 / (4 * dnI)
                     MsgBox("Cannot achieve a high enough leakage offset with this current setting. Setting leakage to max of 127, or " & leak_cycles & " cycles.")
                     ' The clamp keeps the sign of the requested cycles.
-                    If (leak_cycles > 0) Then
+                    If (leakage > 0) Then
                         leakage = 127
                     Else
                         leakage = -127
@@ -123,7 +123,7 @@ Module Mod_REGSET_C1201
             ok = ReadRegister(9, lval, "set_leak Read ")
         End If
 
-        CREG = readmodwr_bitstr(lval, 14, 7, CByte(absleak))
+        CREG = readmodwr_bitstr(lval, 14, 7, absleak)
 
         ' Sign field in bits 21-22: 0 means off, 1 means positive leakage and 2 means negative
         ' leakage.
@@ -329,9 +329,9 @@ Module Mod_REGSET_C1201
         Dim ok As Boolean
         ok = True
 
-        ' The accepted range is 16 to 2^24 inclusive. The whole of register 3 is overwritten, not
+        ' The accepted range is 16 to 2^24 - 1 inclusive. The whole of register 3 is overwritten, not
         ' read and modified.
-        If (Nint > 2 ^ 24) Or (Nint < 16) Then
+        If (Nint >= 2 ^ 24) Or (Nint < 16) Then
             MsgBox("set_Nint : Requested integer divider setting of " & Nint & " is outside the available settings for this synthesiser.")
             ok = False
         End If
@@ -406,6 +406,7 @@ Module Mod_REGSET_C1201
 
         If (f >= 2 ^ 24) Then
             MsgBox("Problem in coverting frac to fixpt in set_Nfrac")
+            ok = False
         End If
 
         If (ok) Then
@@ -472,9 +473,9 @@ Module Mod_REGSET_C1201
         ' The modulator enable is register 6, bit 11.
         set_dsm_on = CBool(setbit(6, 1, 11, on_offb))
 
-        ' The bit is written first so that set_leak sees the modulator as off and writes zero
-        ' leakage.
-        If (Not on_offb And leak_auto) Then
+        ' The bit is written first so that set_leak sees the new state and writes zero leakage
+        ' when it is off.
+        If (leak_auto) Then
             Call set_leak(0)
         End If
 
@@ -813,7 +814,7 @@ Module Mod_REGSET_C1201
 
         ok = ReadRegister(7, lval, "REGSET_C1201 get_lockdet_en")
 
-        lval = lval And 2 ^ 11
+        lval = lval And 8
 
         setting = CBool(lval) And ok
 
@@ -827,42 +828,40 @@ Module Mod_REGSET_C1201
 
         If (frac > 16777215) Then
             MsgBox("wrong frac register value")
+            Return False
         End If
 
         ' Every frac write first sends the oscillator capacitance word with setting 0 and closed
         ' loop.
         Call vco_setcap(0, False)
 
-        WriteRegister(4, frac, "REGSET_C1201 set_frac_register")
+        Dim ok As Boolean = WriteRegister(4, frac, "REGSET_C1201 set_frac_register")
 
         If (leak_auto) Then
             Call set_leak(0)
         End If
 
-        set_frac_register = True
+        set_frac_register = ok
 
     End Function
 
     Public Function get_frac_register(ByRef frac As Long) As Boolean
 
-        ReadRegister(4, frac, "REGSET_C1201 get_frac_register")
-        get_frac_register = True
+        get_frac_register = ReadRegister(4, frac, "REGSET_C1201 get_frac_register")
 
     End Function
 
     Public Function set_intg_register(ByVal intg As Long) As Boolean
 
         'This method uses reg3 to store the integer value
-        WriteRegister(3, intg, "REGSET_C1201 set_intg_register")
-        set_intg_register = True
+        set_intg_register = WriteRegister(3, intg, "REGSET_C1201 set_intg_register")
 
     End Function
 
     Public Function get_intg_register(ByRef intg As Long) As Boolean
 
         'This method uses reg3 to retrieve the integer value
-        ReadRegister(3, intg, "REGSET_C1201 get_intg_register")
-        get_intg_register = True
+        get_intg_register = ReadRegister(3, intg, "REGSET_C1201 get_intg_register")
 
     End Function
 
@@ -1082,7 +1081,7 @@ Module Mod_REGSET_C1201
 
     Public Function get_exact_freq_mode(ByRef channels_per_bnd As Long) As Boolean
 
-        get_exact_freq_mode = getlng(12, 14, 0, channels_per_bnd)
+        get_exact_freq_mode = getlng(12, 24, 0, channels_per_bnd)
 
     End Function
 
