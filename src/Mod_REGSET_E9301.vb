@@ -60,7 +60,7 @@ Module Mod_REGSET_E9301
                 ' The field holds only a 7-bit magnitude. Out-of-range requests are clamped to
                 ' ±127, and the message reports how many cycles that achieves.
                 If Abs(leakage) > 127 Then
-                    leak_cycles = (cur_Nint + cur_Nfrac) * 127 / (4 * cur_dnI) 'This is the maximum number of accumulated cycles based on the current Nfrac and dnI
+                    leak_cycles = Sign(leak_cycles) * (cur_Nint + cur_Nfrac) * 127 / (4 * cur_dnI) 'This is the maximum number of accumulated cycles based on the current Nfrac and dnI
 
                     MsgBox("Cannot achieve a high enough leakage offset with this current setting. Setting leakage to max of 127, or " & leak_cycles & " cycles.")
                     If leak_cycles > 0 Then
@@ -89,7 +89,7 @@ Module Mod_REGSET_E9301
 
         ' Magnitude goes in bits 14-20 and direction in bits 21-22. Direction 0 means off, 1 means
         ' positive and 2 means negative.
-        temp_long = readmodwr_bitstr(temp_long, 14, 7, CByte(mag_leak))
+        temp_long = readmodwr_bitstr(temp_long, 14, 7, mag_leak)
         If leakage = 0 Then
             temp_long = readmodwr_bitstr(temp_long, 21, 2, 0)
         ElseIf leakage > 0 Then
@@ -258,7 +258,7 @@ Module Mod_REGSET_E9301
 
         ' The integer divider must be at least 16. The whole value is written to register 3
         ' without a read-modify-write.
-        If Nint > 16777216 Or Nint < 16 Then
+        If Nint > 16777215 Or Nint < 16 Then
             MsgBox("set_Nint : Requested integer divider setting of " & Nint & " is outside the available settings for this synthesiser.")
             okay = False
         End If
@@ -315,7 +315,10 @@ Module Mod_REGSET_E9301
 
         ' The fraction is stored as 24-bit fixed point. Example: 0.25 * 16777216 = 4194304.
         fixpt_frac = 16777216 * frac
-        If fixpt_frac >= 16777216 Then MsgBox("Problem in coverting frac to fixpt in set_Nfrac")
+        If fixpt_frac >= 16777216 Then
+            MsgBox("Problem in coverting frac to fixpt in set_Nfrac")
+            okay = False
+        End If
 
         If okay Then
             okay = WriteRegister(4, fixpt_frac, "set_Nfrac Write ")
@@ -367,8 +370,9 @@ Module Mod_REGSET_E9301
 
     Public Function set_dsm_on(ByVal on_offb As Boolean) As Boolean
         set_dsm_on = setbit(6, 1, 11, on_offb)
-        ' The modulator bit is written first, so set_leak reads it as off and writes zero leakage.
-        If on_offb = False And leak_auto = True Then set_leak(0)
+        ' The modulator bit is written first, so set_leak reads the new state and writes zero
+        ' leakage when it is off.
+        If leak_auto = True Then set_leak(0)
     End Function
 
     Public Function get_dsm_on(ByRef setting As Boolean) As Boolean
@@ -616,7 +620,7 @@ Module Mod_REGSET_E9301
         Dim okay As Boolean
         Dim temp_long As Long
         okay = ReadRegister(7, temp_long, MODULE_NAME + " get_lockdet_en")
-        temp_long = temp_long And &H800
+        temp_long = temp_long And &H8
         setting = (temp_long <> 0) And okay
         get_lockdet_en = okay
     End Function
@@ -624,31 +628,29 @@ Module Mod_REGSET_E9301
     Public Function set_frac_register(ByVal frac As Long) As Boolean
         If frac > &HFFFFFF Then
             MsgBox("wrong frac register value")
+            Return False
         End If
         ' The VCO is set to capacitor 0 in closed loop, with the address read from the chip,
         ' before the new fraction is written.
         vco_setcap(0, 0, 99)
-        ' The raw 24-bit fraction is written whatever the check above found.
-        WriteRegister(4, frac, MODULE_NAME + " set_frac_register")
+        Dim okay As Boolean = WriteRegister(4, frac, MODULE_NAME + " set_frac_register")
         If leak_auto = True Then
             set_leak(0)
         End If
-        set_frac_register = True
+        set_frac_register = okay
     End Function
 
     Public Function get_frac_register(ByRef frac As Long) As Boolean
-        ReadRegister(4, frac, MODULE_NAME + " get_frac_register")
-        get_frac_register = True
+        get_frac_register = ReadRegister(4, frac, MODULE_NAME + " get_frac_register")
     End Function
 
     Public Function set_intg_register(ByVal intg As Long) As Boolean
-        WriteRegister(3, intg, MODULE_NAME + " set_intg_register")
-        set_intg_register = True
+        Dim okay As Boolean = WriteRegister(3, intg, MODULE_NAME + " set_intg_register")
+        set_intg_register = okay
     End Function
 
     Public Function get_intg_register(ByRef intg As Long) As Boolean
-        ReadRegister(3, intg, MODULE_NAME + " get_intg_register")
-        get_intg_register = True
+        get_intg_register = ReadRegister(3, intg, MODULE_NAME + " get_intg_register")
     End Function
 
     Public Function get_frac_regaddr(ByRef addr As Long) As Boolean
@@ -809,7 +811,7 @@ Module Mod_REGSET_E9301
         End If
     End Function
     Public Function get_exact_freq_mode(ByRef channels_per_bnd As Long) As Boolean
-        get_exact_freq_mode = getlng(12, 14, 0, channels_per_bnd)
+        get_exact_freq_mode = getlng(12, 24, 0, channels_per_bnd)
     End Function
 
     Public Function get_mixer_buffer_gain(ByRef mixer_gain_bits As Long) As Boolean
