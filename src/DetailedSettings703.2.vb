@@ -252,11 +252,14 @@ L0:     Call OnErrorEvent()
     End Sub
 
     Private Sub cmd_reg_03_write_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd_reg_03_write.Click
+        On Error GoTo L0
         Dim reg3_internal As Long
         reg3_internal = 0
         ' CLng reads the box as decimal, which matches the decimal text the read places there.
         reg3_internal = CLng(reg03_15_to_0.Text)
         Call WriteRegister(3, reg3_internal, "")
+        Exit Sub
+L0:     Call OnErrorEvent()
     End Sub
 
     Public Sub cmd_read_all_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd_read_all.Click
