@@ -44,6 +44,11 @@ Public Class DetailedWindowsBTests
         Assert.Equal("ABCDEF", w.reg26_23_to_0.Text)
         Assert.True(w.reg25_0.Checked And w.reg25_15.Checked And Not w.reg25_1.Checked)
         Assert.Equal("8001", w.TextBoxReg19h.Text)
+        ' The 6-bit field of register 22 takes its largest value, 63
+        w.TabControlAllReg.SelectedTab = w.TabPageReg16h
+        w.reg22_5_to_0.Text = "63"
+        Assert.Empty(Closing_MsgBoxes(Sub() w.cmd_reg_22_write.PerformClick()))
+        Assert.Equal("W &H16 &H3F", Last_Write())
 
         w.Button_Clear_Reg_History.PerformClick()
         Assert.Equal("", Get_RW_Regs_History(0, False))

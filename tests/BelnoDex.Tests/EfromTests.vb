@@ -22,6 +22,10 @@ Public Class EfromTests
         Answering_FileDialogs(file, Sub() efrom.load_romfile.PerformClick())
         Assert.Equal("WR 419", efrom.edit_rom_box.Text)
         Assert.Equal(mcode, efrom.mcode_box.Text)
+        ' The program display counts every nibble of the machine code
+        efrom.TabControl1.SelectedTab = efrom.TabPage2
+        efrom.prog_box.PerformClick()
+        Assert.Contains("Nibble Count = " & mcode.Split({" "c, vbCr, vbLf}, StringSplitOptions.RemoveEmptyEntries).Length & vbCrLf, efrom.rom_format_box.Text)
 
         efrom.TabControl1.SelectedTab = efrom.TabPage3
         efrom.read_efrom_all.PerformClick()

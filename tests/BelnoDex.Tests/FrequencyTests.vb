@@ -107,6 +107,13 @@ Public Class FrequencyTests
         Assert.Equal("5", f.TextBox_f_gcd.Text)
         Assert.Equal("10", f.TextBox_reg_12.Text)
         Assert.True(f.CheckBox_main_exact_freq.Checked)
+        ' The manual register 12 window reads back bits 13..0 of 20000
+        Dim aux = BelnoDex.My.MyProject.Forms.FormAuxReg0CHex
+        WriteRegister(12, 20000)
+        aux.Show()
+        aux.Button_Read_Reg0ch.PerformClick()
+        Assert.Equal("3616", aux.TextBox_reg12.Text.Trim())
+        aux.Close()
         Exact_Freq_Ch_Spacing_Mode = False
         f.CheckBox_main_exact_freq.Checked = False
         EXACT_FREQ_ON = 0

@@ -14,6 +14,12 @@ Public Class MainWindowTests
         Assert.Equal("USB S/N: FT55TESTA", f.lbl_USB_SN.Text)
         Assert.Contains("Product : TALDAVEX832ALP6GE", f.Main_ChipInfo_TextBox.Text)
         Assert.Contains("Set ChipEn/RstB hardware pin", Get_RW_Regs_History(0, True))
+        ' With history off on window switch, the reads of an activation are not recorded
+        f.CheckBox_DisableHistWhenSwitchWindow.Checked = True
+        History_INIT()
+        f.frm_BelnoDex_Activate()
+        f.CheckBox_DisableHistWhenSwitchWindow.Checked = False
+        Assert.Equal("", Get_RW_Regs_History(0, False))
         RW_Regs_TALDAVEX_Mode_USB("")
         f.Hide()
     End Sub
@@ -153,6 +159,7 @@ Public Class MainWindowTests
         Assert.Empty(Closing_MsgBoxes(Sub() scan.Button_Start.PerformClick()))
         vco_on = False
         Assert.Equal("3000", scan.TextBox_Range_low.Text)
+        Assert.NotEqual(scan.TextBox_Range_low.BackColor, scan.TextBox_Range_low.ForeColor)
         Assert.InRange(CDbl(scan.TextBox_Range_high.Text), 3549.5, 3550)
         Assert.Equal(Math.Floor(Math.Sqrt(3000 * 3550) / 50), CDbl(Reg(3)), 0)
         ' No lock anywhere

@@ -119,6 +119,10 @@ Public Class ToolWindowsTests
         Assert.Equal({60L, 335544L, 3L, 100000L, 498L}, {Reg(15), Reg(16), Reg(21), Reg(22), Reg(23)})
         ' register 20: dwell on (8), direction down (&H10), ramp enabled (2)
         Assert.Equal(&H1AL, Reg(20))
+        ' An empty duration stops the update before anything but the stop is written
+        ramp.TextBox_Param_Duration.Text = ""
+        Closing_MsgBoxes(Sub() ramp.Button_Update.PerformClick())
+        Assert.Equal({60L, 335544L}, {Reg(15), Reg(16)})
         ramp.Close()
         f.Hide()
     End Sub

@@ -123,6 +123,12 @@ Public Class VcoWindowTests
         Assert.EndsWith("W &H5 &H290 ", Get_RW_Regs_History(1, False, HISTORY_REGADDR_HEX + HISTORY_REGDATA_HEX))
         ReadRegister(5, data)
         Assert.Equal(&H290L, data)
+        ' A family change sets its chip id (5) and leaves no register selected; register 0's
+        ' description shows, and register 0 is written
+        v.combo_Fixed_Freq.SelectedIndex = 1
+        v.txtdec.Text = "5"
+        v.Btn_Write.PerformClick()
+        Assert.EndsWith("W &H5 &H285 ", Get_RW_Regs_History(1, False, HISTORY_REGADDR_HEX + HISTORY_REGDATA_HEX))
     End Sub
 
 End Class
@@ -186,6 +192,10 @@ Public Class DetailedWindowTests
         f.cmd_reg_02_write.PerformClick()
         ReadRegister(2, data)
         Assert.Equal(20L, data)
+        ' 0Ch's read shows the VCO data bits 9..0
+        WriteRegister(12, &H1405)
+        f.cmd_reg_12_read.PerformClick()
+        Assert.Equal("5", f.reg12_9_to_0.Text.Trim())
     End Sub
 
     <Fact>
