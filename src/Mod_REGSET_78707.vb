@@ -719,17 +719,13 @@ Public Module Mod_REGSET_78707
 
 
         ' The function returns whatever WriteRegister returns.
-        Dim flg_success As Boolean = WriteRegister(4, frac, MODULE_NAME & " set_frac_register")
-
-        set_frac_register = flg_success
+        set_frac_register = WriteRegister(4, frac, MODULE_NAME & " set_frac_register")
 
     End Function
 
     Public Function get_frac_register(ByRef frac As Long) As Boolean
 
-        Dim flg_success As Boolean = ReadRegister(4, frac, MODULE_NAME & " get_frac_register")
-
-        get_frac_register = flg_success
+        get_frac_register = ReadRegister(4, frac, MODULE_NAME & " get_frac_register")
 
     End Function
 
@@ -737,9 +733,7 @@ Public Module Mod_REGSET_78707
 
         'choose number - 24bits
 
-        Dim flg_success As Boolean = WriteRegister(3, intg, MODULE_NAME & " set_intg_register")
-
-        set_intg_register = flg_success
+        set_intg_register = WriteRegister(3, intg, MODULE_NAME & " set_intg_register")
 
     End Function
 

@@ -835,13 +835,11 @@ Module Mod_REGSET_C1201
         ' loop.
         Call vco_setcap(0, False)
 
-        Dim ok As Boolean = WriteRegister(4, frac, "REGSET_C1201 set_frac_register")
+        set_frac_register = WriteRegister(4, frac, "REGSET_C1201 set_frac_register")
 
         If (leak_auto) Then
             Call set_leak(0)
         End If
-
-        set_frac_register = ok
 
     End Function
 

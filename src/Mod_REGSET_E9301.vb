@@ -633,11 +633,10 @@ Module Mod_REGSET_E9301
         ' The VCO is set to capacitor 0 in closed loop, with the address read from the chip,
         ' before the new fraction is written.
         vco_setcap(0, 0, 99)
-        Dim okay As Boolean = WriteRegister(4, frac, MODULE_NAME + " set_frac_register")
+        set_frac_register = WriteRegister(4, frac, MODULE_NAME + " set_frac_register")
         If leak_auto = True Then
             set_leak(0)
         End If
-        set_frac_register = okay
     End Function
 
     Public Function get_frac_register(ByRef frac As Long) As Boolean
@@ -645,8 +644,7 @@ Module Mod_REGSET_E9301
     End Function
 
     Public Function set_intg_register(ByVal intg As Long) As Boolean
-        Dim okay As Boolean = WriteRegister(3, intg, MODULE_NAME + " set_intg_register")
-        set_intg_register = okay
+        set_intg_register = WriteRegister(3, intg, MODULE_NAME + " set_intg_register")
     End Function
 
     Public Function get_intg_register(ByRef intg As Long) As Boolean
