@@ -1,8 +1,8 @@
 Imports App = BelnoDex.My.MyProject
 
 ''' <summary>
-''' The windows that need nothing beyond the build and the start (issue 14), opened as the program
-''' opens them, on the board's stand-in.
+''' The history, SPI, VCO and detailed register windows, opened as the program opens them, on
+''' the board's stand-in.
 ''' </summary>
 Public Class HistoryWindowTests
 
