@@ -231,7 +231,7 @@ ErrorHandler:
     End Sub
 
     Private Sub DetailedSettings87797_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.GotFocus
-        MsgBox("got focus")
+        System.Diagnostics.Debug.WriteLine("got focus")
     End Sub
 
     Private Sub DetailedSettings87797_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
