@@ -135,7 +135,7 @@ errorhandle:
         Call reg_13_read_and_update_form()
     End Sub
 
-    Private Sub DetailedSettings750_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
+    Private Sub DetailedSettings703_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
         ' Refreshes on activation only when auto update is enabled on the main form.
         If Frm_BelnoDex_Interface.CheckBox_auto_update.Checked Then
             Call Activate_703()

@@ -205,7 +205,7 @@ ErrorHandler:
     ''' Activated fires on every switch back to this window, so with auto-update checked each switch
     ''' rereads every register.
     ''' </summary>
-    Private Sub DetailedSettings87797_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
+    Private Sub DetailedSettings704_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
         If Frm_BelnoDex_Interface.CheckBox_auto_update.Checked = True Then
             Activate_87797()
         End If
@@ -230,11 +230,11 @@ ErrorHandler:
         DISABLE_RW_REGS_HISTORY = hist_state
     End Sub
 
-    Private Sub DetailedSettings87797_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.GotFocus
+    Private Sub DetailedSettings704_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.GotFocus
         System.Diagnostics.Debug.WriteLine("got focus")
     End Sub
 
-    Private Sub DetailedSettings87797_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub DetailedSettings704_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim vsc As New VScrollBar
         vsc.Dock = DockStyle.Right
         Read_All_Regs_and_Update_Form()

@@ -655,7 +655,7 @@ OnError:
         System.Diagnostics.Debug.WriteLine("got focus")
     End Sub
 
-    Private Sub DetailedSettings78702_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub DetailedSettings78707_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Dim VScrollBar1 As New VScrollBar()
 

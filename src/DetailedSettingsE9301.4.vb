@@ -156,7 +156,7 @@ Partial Public Class DetailedSettingsE9301
     End Sub
 
 
-    Private Sub DetailedSettingsC1201_Activated(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Activated
+    Private Sub DetailedSettingsE9301_Activated(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Activated
         ' Relabels the controls for this one product on every activation. It runs before the
         ' interface check, so the labels change even with no hardware attached.
         If (CURRENT_CHIP_INFO.PROD_ID = "TALDAVEX6183LP5HE") Then

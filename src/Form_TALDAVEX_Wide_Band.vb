@@ -51,7 +51,7 @@ Public Class Form_TALDAVEX_Wide_Band
     ''' <summary>
     ''' Refreshing on every activation keeps the diagram in step with edits made in the main window.
     ''' </summary>
-    Private Sub Form_HMCxxx_RF_Block_Diagram_Activated(sender As System.Object, e As System.EventArgs) Handles Me.Activated
+    Private Sub Form_TALDAVEX_Wide_Band_Activated(sender As System.Object, e As System.EventArgs) Handles Me.Activated
         Call Update_Form()
     End Sub
     Private Sub Form1_MouseDown(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown

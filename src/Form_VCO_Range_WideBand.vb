@@ -481,7 +481,7 @@ Public Class Form_VCO_Range_WideBand
   ''' Runs on every activation. Chips not listed keep their labels as they are, and label text
   ''' blanked here is not restored.
   ''' </summary>
-  Private Sub Form_VCO_Range_Activated(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Activated
+  Private Sub Form_VCO_Range_WideBand_Activated(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Activated
     Select Case CURRENT_CHIP_INFO.PROD_ID
       Case "TALDAVEX829LP6GE"
         Label_Low_Range.Visible = True
