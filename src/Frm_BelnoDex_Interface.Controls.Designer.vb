@@ -1,6 +1,62 @@
 Partial Class Frm_BelnoDex_Interface
     Inherits System.Windows.Forms.Form
 
+    Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents MenuStrip_Help As System.Windows.Forms.MenuStrip
+    Friend WithEvents txt_Xtal_Freq As System.Windows.Forms.TextBox
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents txt_Reference_Divider As System.Windows.Forms.TextBox
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents txt_Comparison_Freq As System.Windows.Forms.TextBox
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents pnl_Accessories As System.Windows.Forms.Panel
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Panel4 As System.Windows.Forms.Panel
+    Friend WithEvents Label24 As System.Windows.Forms.Label
+    Friend WithEvents HelpToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents txt_VCO_Frequency As System.Windows.Forms.TextBox
+    Friend WithEvents lbl_VCO_Freq As System.Windows.Forms.Label
+    Friend WithEvents cmd_change_freq As System.Windows.Forms.Button
+    Friend WithEvents cmd_VCO_Freq_Scan As System.Windows.Forms.Button
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents txt_Freq_Step As System.Windows.Forms.TextBox
+    Friend WithEvents lbl_VCO_Freq_Step As System.Windows.Forms.Label
+    Friend WithEvents txt_vco_to_out_divider As System.Windows.Forms.TextBox
+    Friend WithEvents Button_LoadHistoryForm As System.Windows.Forms.Button
+    Friend WithEvents Open_Detailed_GUI_Button As System.Windows.Forms.Button
+    Friend WithEvents Select_CHIP_ID_Button As System.Windows.Forms.Button
+    Friend WithEvents lbl_USB_SN As System.Windows.Forms.Label
+    Friend WithEvents Button_Copy_to_Reg As System.Windows.Forms.Button
+    Friend WithEvents Label_Freq_Err As System.Windows.Forms.Label
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents txt_vco_freq_err As System.Windows.Forms.TextBox
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents TextBox_synth_freq_from_REG As System.Windows.Forms.TextBox
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents TextBox_VCO_freq_from_REG As System.Windows.Forms.TextBox
+    Friend WithEvents GroupBox_HW_ChipEn_RstB_PIN As System.Windows.Forms.GroupBox
+    Friend WithEvents RadioButton_ChipEn_RstB_Pin_0 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton_ChipEn_RstB_Pin_1 As System.Windows.Forms.RadioButton
+    Friend WithEvents Button_SPI_Direct_1 As System.Windows.Forms.Button
+    Friend WithEvents Button_SPI_Direct_2 As System.Windows.Forms.Button
+    Friend WithEvents CheckBox_Frac_Mode As System.Windows.Forms.CheckBox
+    Friend WithEvents Button_VCO_Freq_Dn As System.Windows.Forms.Button
+    Friend WithEvents Button_VCO_Freq_UP As System.Windows.Forms.Button
+    Friend WithEvents Label_Check_Lock As System.Windows.Forms.Label
+    Friend WithEvents Button_Check_Lock As System.Windows.Forms.Button
+    Friend WithEvents Button_Revision_History As System.Windows.Forms.Button
+    Friend WithEvents txt_vco_to_ps_divider As System.Windows.Forms.TextBox
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents Label25 As System.Windows.Forms.Label
+    Friend WithEvents TextBox_OUT_freq_from_REG As System.Windows.Forms.TextBox
     Friend WithEvents Label19 As System.Windows.Forms.Label
     Friend WithEvents Label23 As System.Windows.Forms.Label
     Friend WithEvents Label22 As System.Windows.Forms.Label
@@ -56,5 +112,4 @@ Partial Class Frm_BelnoDex_Interface
     Friend WithEvents ToolTip_rf_power_register As System.Windows.Forms.ToolTip
     Friend WithEvents Label_rf_output_divider As System.Windows.Forms.Label
     Friend WithEvents TextBox_rf_output_divider As System.Windows.Forms.TextBox
-
 End Class

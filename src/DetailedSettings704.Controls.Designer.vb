@@ -1,5 +1,68 @@
-Partial Class DetailedSettings832A
+Partial Class DetailedSettings704
     Inherits System.Windows.Forms.Form
+
+    Friend WithEvents cmd_open_Main As System.Windows.Forms.Button
+    Friend WithEvents GroupBox15 As System.Windows.Forms.GroupBox
+    Friend WithEvents cmd_reg_16_read As System.Windows.Forms.Button
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox14 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents reg13_12_to_11 As System.Windows.Forms.ComboBox
+    Friend WithEvents reg13_10 As System.Windows.Forms.CheckBox
+    Friend WithEvents cmd_reg_15_write As System.Windows.Forms.Button
+    Friend WithEvents cmd_reg_15_read As System.Windows.Forms.Button
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents reg15_4_to_0 As System.Windows.Forms.ComboBox
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents reg11_10 As System.Windows.Forms.CheckBox
+    Friend WithEvents reg11_11 As System.Windows.Forms.CheckBox
+    Friend WithEvents reg11_9 As System.Windows.Forms.CheckBox
+    Friend WithEvents reg11_4 As System.Windows.Forms.CheckBox
+    Friend WithEvents reg11_3 As System.Windows.Forms.CheckBox
+    Friend WithEvents cmd_reg_11_write As System.Windows.Forms.Button
+    Friend WithEvents cmd_reg_11_read As System.Windows.Forms.Button
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents reg11_2_to_0 As System.Windows.Forms.ComboBox
+    Friend WithEvents reg11_6 As System.Windows.Forms.CheckBox
+    Friend WithEvents reg11_5 As System.Windows.Forms.CheckBox
+    Friend WithEvents GroupBox12 As System.Windows.Forms.GroupBox
+    Friend WithEvents cmd_reg_10_write As System.Windows.Forms.Button
+    Friend WithEvents cmd_reg_10_read As System.Windows.Forms.Button
+    Friend WithEvents GroupBox4 As System.Windows.Forms.GroupBox
+    Friend WithEvents reg07_2_to_0 As System.Windows.Forms.ComboBox
+    Friend WithEvents cmd_reg_07_write As System.Windows.Forms.Button
+    Friend WithEvents reg07_6 As System.Windows.Forms.CheckBox
+    Friend WithEvents reg07_13 As System.Windows.Forms.CheckBox
+    Friend WithEvents reg07_11_to_10 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label57 As System.Windows.Forms.Label
+    Friend WithEvents reg07_3 As System.Windows.Forms.CheckBox
+    Friend WithEvents reg07_4 As System.Windows.Forms.CheckBox
+    Friend WithEvents reg07_5 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label56 As System.Windows.Forms.Label
+    Friend WithEvents cmd_reg_07_read As System.Windows.Forms.Button
+    Friend WithEvents reg07_12 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label58 As System.Windows.Forms.Label
+    Friend WithEvents reg07_9_to_7 As System.Windows.Forms.ComboBox
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents reg00_0 As System.Windows.Forms.CheckBox
+    Friend WithEvents cmd_reg_00_write As System.Windows.Forms.Button
+    Friend WithEvents cmd_read_all As System.Windows.Forms.Button
+    Friend WithEvents GroupBox9 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label26 As System.Windows.Forms.Label
+    Friend WithEvents reg02_13_to_0 As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents cmd_reg_02_write As System.Windows.Forms.Button
+    Friend WithEvents cmd_reg_02_read As System.Windows.Forms.Button
+    Friend WithEvents GroupBox8 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents reg03_18_to_0 As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents cmd_reg_03_write As System.Windows.Forms.Button
+    Friend WithEvents cmd_reg_03_read As System.Windows.Forms.Button
+    Friend WithEvents GroupBox6 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox7 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label29 As System.Windows.Forms.Label
+    Friend WithEvents reg04_23_to_0frac As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents Label28 As System.Windows.Forms.Label
+    Friend WithEvents reg04_23_to_0 As System.Windows.Forms.MaskedTextBox
 
     Friend WithEvents cmd_reg_04_hextofrac As System.Windows.Forms.Button
     Friend WithEvents cmd_reg_04_fractohex As System.Windows.Forms.Button
