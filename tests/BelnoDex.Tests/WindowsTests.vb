@@ -53,6 +53,8 @@ Public Class HistoryWindowTests
         h.Button_clear_history.PerformClick()
         Assert.Equal("", h.TextBox_History_RW_Regs.Text)
         Assert.Equal("", Get_RW_Regs_History(0, False))
+        ' Once shown, its text box measures every line on each access, which slows later tests
+        h.Close()
     End Sub
 
 End Class
