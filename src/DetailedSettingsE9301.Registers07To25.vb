@@ -215,7 +215,7 @@ CatchError:
     End Sub
 
     ''' <summary>
-    ''' Writes register 10 from a single text box. The helper is given the range 0..131071, and
+    ''' Writes register 10 from a single text box. The helper is given the range 0..262143, and
     ''' value stays 0 if nothing is parsed into it.
     ''' </summary>
     Private Sub cmd_reg_10_write_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd_reg_10_write.Click
@@ -224,7 +224,7 @@ CatchError:
         On Error GoTo CatchError
         Dim value As Integer
 
-        GetLong_from_TxtBox(value, True, reg10_17_to_0, 0, 131071, False)
+        GetLong_from_TxtBox(value, True, reg10_17_to_0, 0, 262143, False)
 
         BelnoDex.Generic_RW_Regs.WriteRegister(10, value, "")
 
