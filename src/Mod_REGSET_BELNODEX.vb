@@ -665,7 +665,7 @@ Module Mod_REGSET_BELNODEX
             Case REGSET_78707 : get_frac_regaddr = Mod_REGSET_78707.get_frac_regaddr(addr)
             Case REGSET_87797 : get_frac_regaddr = Mod_REGSET_87797.get_frac_regaddr(addr)
             Case REGSET_701 : get_frac_regaddr = Mod_REGSET_701.get_frac_regaddr(addr)
-            Case REGSET_703 : get_frac_regaddr = Mod_REGSET_701.get_frac_regaddr(addr)
+            Case REGSET_703 : get_frac_regaddr = Mod_REGSET_703.get_frac_regaddr(addr)
             Case REGSET_C1201 : get_frac_regaddr = Mod_REGSET_C1201.get_frac_regaddr(addr)
             Case REGSET_E9301 : get_frac_regaddr = Mod_REGSET_E9301.get_frac_regaddr(addr)
             Case Else : MsgBox("REGSET not defined") : Return False
