@@ -111,8 +111,6 @@ Public Class History_RW_Regs_Form
             Me.CheckBox_show_reg.Text = "Display Read/Writ"
         End If
 
-        ' Toggling this filter discards all logged history before the redraw.
-        Generic_RW_Regs.History_INIT()
         Me.TextBox_History_RW_Regs.Text = ""
         Update_TextBox()
 

@@ -44,11 +44,14 @@ Public Class HistoryWindowTests
         Assert.Equal("W &H1 &H3E9 ", l(0))
         Assert.Equal("R &H1A &H12C ", l(24))
         Assert.Equal(Get_RW_Regs_History(0, False, HISTORY_REGADDR_HEX + HISTORY_REGDATA_HEX), h.TextBox_History_RW_Regs.Text)
-        ' Write only (switching it empties the history): reads are left out
+        ' Write only: the history is kept and its reads are left out
         h.CheckBox_show_reg.Checked = True
         WriteRegister(3, 7, "w")
         ReadRegister(26, data)
-        Assert.Equal({"W &H3 &H7 w"}, Shown(h))
+        l = Shown(h)
+        Assert.Equal(25, l.Length)
+        Assert.Equal("W &H1 &H3E9 ", l(0))
+        Assert.Equal("W &H3 &H7 w", l(24))
         ' Clear empties the window and the history
         h.Button_clear_history.PerformClick()
         Assert.Equal("", h.TextBox_History_RW_Regs.Text)
