@@ -255,9 +255,9 @@ L0:     Call OnErrorEvent()
         On Error GoTo L0
         Dim reg3_internal As Long
         reg3_internal = 0
-        ' CLng reads the box as decimal, which matches the decimal text the read places there.
-        reg3_internal = CLng(reg03_15_to_0.Text)
-        Call WriteRegister(3, reg3_internal, "")
+        ' The box is read as decimal, which matches the decimal text the read places there, and
+        ' only a value that bits 15 to 0 can hold is written.
+        If GetLong_from_MaskedTxtBox(reg3_internal, False, reg03_15_to_0, 0, 65535, False) Then Call WriteRegister(3, reg3_internal, "")
         Exit Sub
 L0:     Call OnErrorEvent()
     End Sub

@@ -62,6 +62,10 @@ Public Class DetailedWindowsBTests
         w.reg03_15_to_0.Text = "100"
         w.cmd_reg_03_write.PerformClick()
         Assert.Equal("W &H3 &H64", Last_Write())
+        ' A value over bits 15..0 is refused and not written
+        w.reg03_15_to_0.Text = "70000"
+        Assert.Equal({"Not in range." & vbNewLine & "MIN: 0  MAX: 65535"}, Closing_MsgBoxes(Sub() w.cmd_reg_03_write.PerformClick()))
+        Assert.Equal("W &H3 &H64", Last_Write())
         w.reg03_15_to_0.Text = ""
         w.cmd_read_all.PerformClick()
         Assert.Equal("100", w.reg03_15_to_0.Text.Trim())
