@@ -22,7 +22,7 @@ Public Class FTDI_Form_Summary
   Sub FTDI_Form_Summary_Refresh_All()
 
     ' Load the list of devices
-    Dim Dev_Num As Byte
+    Dim Dev_Num As Integer
     Dim List_Of_Devices As String
 
     List_Of_Devices = ""

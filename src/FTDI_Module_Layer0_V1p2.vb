@@ -144,7 +144,7 @@ Module FTDI_Module_Layer0_V1p2
     (ByVal lngHandle As Integer, _
     ByVal Latency As Byte) As Integer
 
-    Public Declare Sub Sleep Lib "kernel32" (ByVal dwMilliseconds As Long)
+    Public Declare Sub Sleep Lib "kernel32" (ByVal dwMilliseconds As Integer)
 
     ''------------------------------------------------------------------------------------------------------------------------
     ''basic MPSSE COMMANDS
@@ -175,12 +175,12 @@ Module FTDI_Module_Layer0_V1p2
     ''' and only the Boolean results report it.
     ''' </summary>
     Public FT_LAYER_0_MSGBOX_ENABLE As Boolean = True
-    Public Sub FTDI_Report_ConnectedDevices(ByRef N As Byte, ByRef ListOfDevices As String)
+    Public Sub FTDI_Report_ConnectedDevices(ByRef N As Integer, ByRef ListOfDevices As String)
         Dim indx As Byte
         Dim s1 As String = ""
         Dim s2 As String
         Dim s3 As String
-        N = CByte(GetFTDeviceCount())
+        N = GetFTDeviceCount()
         ListOfDevices = "Error Reading Connected Devices"
         If N >= 0 Then
             If N = 0 Then
@@ -207,10 +207,6 @@ Module FTDI_Module_Layer0_V1p2
             End If
         End If
     End Sub
-    ''' <summary>
-    ''' Num_of_Devices is an Integer passed to a ByRef Byte parameter; VB copies the value back
-    ''' after the call.
-    ''' </summary>
     Public Sub FTDI_MsgBox_ConnectedDevices()
         Dim Num_of_Devices As Integer
         Dim s1 As String = ""

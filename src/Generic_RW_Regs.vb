@@ -75,9 +75,6 @@ Module Generic_RW_Regs
             'Temporarily turn the dialog mesg to true but after returning to initial status...
             FT_LAYER_0_MSGBOX_ENABLE = True
             write_status = RW_Regs_Write_USB(address, data, fifo_str_msg & "WriteRegister: Issue Writing to USB Device" & Chr(13) & Chr(10))
-            ' End stops the whole application, so a failed write is never logged or returned and
-            ' the flag is not restored.
-            If (write_status = False) Then End
             FT_LAYER_0_MSGBOX_ENABLE = save_dialog_status
         End If
 

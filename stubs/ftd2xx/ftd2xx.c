@@ -37,6 +37,7 @@
 #define FT_DEVICE_NOT_FOUND 2
 #define FT_DEVICE_NOT_OPENED 3
 #define FT_INVALID_PARAMETER 6
+#define FT_OTHER_ERROR 18
 
 #define FT_LIST_NUMBER_ONLY 0x80000000u
 #define FT_LIST_BY_INDEX 0x40000000u
@@ -261,6 +262,8 @@ int FT_ListDevices(void *arg1, void *arg2, int dwFlags)
 {
     unsigned flags = (unsigned)dwFlags;
     if (flags & FT_LIST_NUMBER_ONLY) {
+        if (atoi(env("BELNODEX_STUB_DEVICES", "2")) < 0)
+            return FT_OTHER_ERROR;     /* a negative setting: the driver fails to count */
         *(int32_t *)arg1 = devices();
         return FT_OK;
     }

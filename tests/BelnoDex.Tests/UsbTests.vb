@@ -21,6 +21,12 @@ Public Class UsbTests
         WriteRegister(0, &H1)
         ReadRegister(0, data)
         Assert.Equal(&HC1201L, data)
+        ' A write the board does not take is logged as an error and returned, and the program goes on
+        FTDI_Close_Device(Handle_USB_SynthBoard, "")
+        Dim written As Boolean = True
+        Assert.Contains(Closing_MsgBoxes(Sub() written = WriteRegister(5, 1)), Function(m) m.EndsWith("ABORT APPLICATION?"))
+        Assert.False(written)
+        Assert.EndsWith("W 5 1 ERR ", Get_RW_Regs_History(0, True))
     End Sub
 
     <Fact>
@@ -75,6 +81,12 @@ Public Class UsbTests
         ' No device: the user closes the chooser, the open fails
         Assert.False(Open_Board("97375", "0", chooser:=Sub(f) f.Close()))
         Assert.True(USB_INERFACE_UNPLUGED)
+        ' The driver fails to count the devices: the chooser says so
+        Closing_MsgBoxes(Sub() Assert.False(Open_Board("97375", "-1", chooser:=Sub(f)
+                                                                                   listed = f.Lbl_NoOfDev.Text & " " & f.Txt_ListOfDev.Text
+                                                                                   f.Close()
+                                                                               End Sub)))
+        Assert.Equal("-1 Error Reading Connected Devices", listed)
         ' One device listed: the chooser lists it, the user types its serial and opens it
         Assert.True(Open_Board("97375", "1", chooser:=Sub(f)
                                                         listed = f.Lbl_NoOfDev.Text & " " & f.Txt_ListOfDev.Text
