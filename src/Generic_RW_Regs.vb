@@ -68,7 +68,7 @@ Module Generic_RW_Regs
         Dim write_status As Boolean = True
 
         ' The message-box flag is forced True only for the USB call and then restored, so the
-        ' caller's setting survives a successful write.
+        ' caller's setting survives the write, and a failed write is logged with the ERR prefix.
         If (INTERFACE_NONE = False) Then
             'if FT_LAYER_0_MSGBOX_ENABLE set to True in Register MainForm => need to set it to True since we note expect and interruption on SPI2USB_FRAME_TX
             Dim save_dialog_status As Boolean = FT_LAYER_0_MSGBOX_ENABLE
